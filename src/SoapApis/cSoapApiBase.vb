@@ -34,7 +34,7 @@ Namespace SoapApis
                     cs.Write(inputByteArray, 0, inputByteArray.Length)
                     cs.FlushFinalBlock()
 
-                    szReturn = Convert.ToBase64String(ms.ToArray)
+                    szReturn = System.Convert.ToBase64String(ms.ToArray)
 
                 Catch ex As Exception
 
@@ -128,7 +128,7 @@ Namespace SoapApis
 
                 Try
 
-                    szAuthHeader = Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(szUserPass))
+                    szAuthHeader = System.Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(szUserPass))
 
                 Catch ex As Exception
 
