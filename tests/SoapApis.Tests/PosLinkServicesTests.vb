@@ -1,0 +1,41 @@
+Imports SoapApis.SoapApis
+Imports CL = SoapApis.PosLinkCashLessService
+Imports CN = SoapApis.PosLinkConnectService
+
+' J14, J15, J16, J18, J19, J20: the PosLink services through their wrappers, against the stand-in.
+Public Class PosLinkServicesTests
+
+    <Fact>
+    Public Sub J14_CashlessFunds()
+        Dim w As New cPosLinkCashLessSoapRequests
+        w.Url = StandIn.Url("PosLinkCashLessService.asmx")
+        Dim r As CL.cCreditDebitFundResult = w.CreditDebitFund("TOK", "G-1", 1, 2, 15, 12, 2026, 10, 30, 77, 0, CL.enumTransType.None, CL.enumTransSource.None, 0, 12.5, 4, "")
+        Assert.False(r.m_bError)
+        Assert.Contains("<szTransGUID>G-1</szTransGUID>", w.GetRequestXml)
+        Assert.Contains("<dValue>12.5</dValue>", w.GetRequestXml)
+        Dim arrFunds() As CL.cUseFundRec = {New CL.cUseFundRec With {.m_iFundNo = 1, .m_dUseValue = 2.5D}, New CL.cUseFundRec With {.m_iFundNo = 2, .m_dUseValue = 7.25D}}
+        Assert.False(w.CreditDebitMultiFund("TOK", "G-2", 1, arrFunds, 15, 12, 2026, 10, 31, 77, 0, CL.enumTransType.None, CL.enumTransSource.None, 0, 9.75, "G-1").m_bError)
+        Assert.Contains(">7.25</m_dUseValue>", w.GetRequestXml)
+        Assert.Contains("CreditDebitMultiFundResponse", w.GetResponseXml)
+        Assert.NotNull(w.CreditDebitFundByCard("TOK", "G-3", 1, 2, 15, 12, 2026, 10, 32, "6001", CL.enumTransType.None, CL.enumTransSource.None, 0, -3, 4, ""))
+        Assert.Contains("<szCardno>6001</szCardno>", w.GetRequestXml)
+        Assert.Equal(CL.eNumErrorStatus.NoError, w.ServiceTest("TOK", "u", "p").m_eCompanyError)
+    End Sub
+
+    <Fact>
+    Public Sub J15_ConnectInitStatusLongPoll()
+        Dim w As New cPosLinkConnectSoapRequests
+        w.Url = StandIn.Url("PosLinkService.asmx")
+        Assert.False(w.Init("C1", "", "L1", 3).m_bError)
+        Assert.Contains("<szLocation>L1</szLocation><iTerminalNo>3</iTerminalNo>", w.GetRequestXml)
+        Assert.False(w.Status2("C1", "S-1", "L1", 3, 2).m_bConnected)
+        Assert.Contains("<szSessionKey>S-1</szSessionKey>", w.GetRequestXml)
+        Assert.NotNull(w.LongPollRequest("C1", "L1", 3, 2, 30, "u", "p"))
+        Assert.Contains("<iTimeOutSeconds>30</iTimeOutSeconds>", w.GetRequestXml)
+        Dim objPoll As New CN.cPollInfo With {.m_iJobCode = 4, .m_szRequestID = "R-9", .m_szData = "{""a"":1}"}
+        Assert.NotNull(w.LongPollResponse(objPoll))
+        Assert.Contains(">R-9</m_szRequestID>", w.GetRequestXml)
+        Assert.Contains("LongPollResponseResponse", w.GetResponseXml)
+    End Sub
+
+End Class
