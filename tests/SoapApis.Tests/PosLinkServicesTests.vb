@@ -1,6 +1,7 @@
 Imports SoapApis.SoapApis
 Imports CL = SoapApis.PosLinkCashLessService
 Imports CN = SoapApis.PosLinkConnectService
+Imports LD = SoapApis.PosLinkLedgerDepositWebService
 
 ' J14, J15, J16, J18, J19, J20: the PosLink services through their wrappers, against the stand-in.
 Public Class PosLinkServicesTests
@@ -36,6 +37,22 @@ Public Class PosLinkServicesTests
         Assert.NotNull(w.LongPollResponse(objPoll))
         Assert.Contains(">R-9</m_szRequestID>", w.GetRequestXml)
         Assert.Contains("LongPollResponseResponse", w.GetResponseXml)
+    End Sub
+
+    <Fact>
+    Public Sub J16_LedgerDeposits()
+        Dim w As New cPosLinkLedgerSoapRequests
+        w.Url = StandIn.Url("PosLinkLedgerDepositService.asmx")
+        Dim objRec As New LD.cLedgerDepositListRec With {.m_lCustomerNo = 77, .m_lRef = 501, .m_szDescription = "Wedding deposit"}
+        Dim r As LD.cLedgerDepositResult = w.AddNewLedgerDeposit("K1", 15, 12, 2026, 10, 31, 9, "Ann", 250.0, objRec, LD.eLedgerDepositTakeUseType.None, 2, True, False, "GBP")
+        Assert.Equal(LD.eNumErrorStatus.NoError, r.m_eErrorCode)
+        Assert.Contains("<objRec><m_lCustomerNo>77</m_lCustomerNo><m_lRef>501</m_lRef><m_szDescription>Wedding deposit</m_szDescription>", w.GetRequestXml)
+        Assert.Contains("<dValue>250</dValue>", w.GetRequestXml)
+        Assert.NotNull(w.GetLedgerDepositListByCustomer("K1", 15, 12, 2026, 10, 30, 77, LD.enumLedgerDepositListMode.None, LD.eNumEnabledOnPosSelection.None, LD.eNumShowCompleteSelection.None))
+        Assert.Contains("<lCustomerNo>77</lCustomerNo>", w.GetRequestXml)
+        Assert.NotNull(w.RemoveLedgerDeposit("K1", 501, 15, 12, 2026, 11, 0, "GBP"))
+        Assert.Contains("<lDetID>501</lDetID>", w.GetRequestXml)
+        Assert.Contains("RemoveLedgerDepositResponse", w.GetResponseXml)
     End Sub
 
 End Class
