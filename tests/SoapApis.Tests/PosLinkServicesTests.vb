@@ -2,6 +2,7 @@ Imports SoapApis.SoapApis
 Imports CL = SoapApis.PosLinkCashLessService
 Imports CN = SoapApis.PosLinkConnectService
 Imports LD = SoapApis.PosLinkLedgerDepositWebService
+Imports PL = SoapApis.PosLinkPlayLinkWebService
 
 ' J14, J15, J16, J18, J19, J20: the PosLink services through their wrappers, against the stand-in.
 Public Class PosLinkServicesTests
@@ -53,6 +54,20 @@ Public Class PosLinkServicesTests
         Assert.NotNull(w.RemoveLedgerDeposit("K1", 501, 15, 12, 2026, 11, 0, "GBP"))
         Assert.Contains("<lDetID>501</lDetID>", w.GetRequestXml)
         Assert.Contains("RemoveLedgerDepositResponse", w.GetResponseXml)
+    End Sub
+
+    <Fact>
+    Public Sub J18_PlayBookingsCheckIn()
+        Dim w As New cPosLinkPlayLinkSoapRequests
+        w.Url = StandIn.Url("PosLinkPlayLinkService.asmx")
+        Assert.Equal(PL.eNumErrorStatus.NoError, w.GetPlayLinkBookings("K1", 2, 15, 12, 2026, PL.eBookingStatus.None).m_eErrorCode)
+        Assert.Contains("<iBookingArea>2</iBookingArea>", w.GetRequestXml)
+        Assert.False(w.GetPlayLinkBooking("K1", 4101).m_bBookingFound)
+        Assert.Contains("<lBookingRef>4101</lBookingRef>", w.GetRequestXml)
+        Dim arrBuff() As Byte = System.Text.Encoding.UTF8.GetBytes("4101;IN;10:05")
+        Assert.NotNull(w.HandlePlayLinkCheckInCheckOut("K1", "checkin.txt", arrBuff, arrBuff.Length, PL.eBookingStatus.None))
+        Assert.Contains("<arrBuff>" & Convert.ToBase64String(arrBuff) & "</arrBuff><lDataLength>13</lDataLength>", w.GetRequestXml)
+        Assert.Contains("HandlePlayLinkCheckInCheckOutResponse", w.GetResponseXml)
     End Sub
 
 End Class
