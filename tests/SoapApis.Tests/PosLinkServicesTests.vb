@@ -3,6 +3,7 @@ Imports CL = SoapApis.PosLinkCashLessService
 Imports CN = SoapApis.PosLinkConnectService
 Imports LD = SoapApis.PosLinkLedgerDepositWebService
 Imports PL = SoapApis.PosLinkPlayLinkWebService
+Imports RM = SoapApis.PosLinkRoomWebService
 
 ' J14, J15, J16, J18, J19, J20: the PosLink services through their wrappers, against the stand-in.
 Public Class PosLinkServicesTests
@@ -68,6 +69,21 @@ Public Class PosLinkServicesTests
         Assert.NotNull(w.HandlePlayLinkCheckInCheckOut("K1", "checkin.txt", arrBuff, arrBuff.Length, PL.eBookingStatus.None))
         Assert.Contains("<arrBuff>" & Convert.ToBase64String(arrBuff) & "</arrBuff><lDataLength>13</lDataLength>", w.GetRequestXml)
         Assert.Contains("HandlePlayLinkCheckInCheckOutResponse", w.GetResponseXml)
+    End Sub
+
+    <Fact>
+    Public Sub J19_RoomChargesSettlement()
+        Dim w As New cPosLinkRoomSoapRequests
+        w.Url = StandIn.Url("PosLinkRoomService.asmx")
+        Assert.Equal(RM.eNumRoomChargeStatus.None, w.AddRoomCharge("K1", 1, 204, 9001, 1, 55, 2, "Dinner", 42.5D, 7, 15, 12, 2026, 20, 15, 0, 1).m_eErrorCode)
+        Assert.Contains("<lRoomNo>204</lRoomNo><lBookingRef>9001</lBookingRef>", w.GetRequestXml)
+        Dim arrItems() As RM.cRoomChargeItem = {New RM.cRoomChargeItem With {.m_lOffset = 55, .m_dTotalVal = 42.5D}, New RM.cRoomChargeItem With {.m_lOffset = 56, .m_dTotalVal = 19.99D}}
+        Assert.Equal(0D, w.AddRoomChargeBulk("K1", 1, 204, 9001, 15, 12, 2026, 7, arrItems).m_dTotalPosted)
+        Assert.Contains(">19.99</m_dTotalVal>", w.GetRequestXml)
+        Assert.NotNull(w.AddRoomSettleMent("K1", 1, 204, 9001, 62.49D, 7, 16, 12, 2026, 9, 0, 3, "Visa"))
+        Assert.Contains("<dTotalVal>62.49</dTotalVal>", w.GetRequestXml)
+        Assert.Contains("<szMediaDesc>Visa</szMediaDesc>", w.GetRequestXml)
+        Assert.Contains("AddRoomSettleMentResponse", w.GetResponseXml)
     End Sub
 
 End Class
