@@ -4,6 +4,7 @@ Imports CN = SoapApis.PosLinkConnectService
 Imports LD = SoapApis.PosLinkLedgerDepositWebService
 Imports PL = SoapApis.PosLinkPlayLinkWebService
 Imports RM = SoapApis.PosLinkRoomWebService
+Imports TR = SoapApis.PosLinkTableResWebService
 
 ' J14, J15, J16, J18, J19, J20: the PosLink services through their wrappers, against the stand-in.
 Public Class PosLinkServicesTests
@@ -84,6 +85,21 @@ Public Class PosLinkServicesTests
         Assert.Contains("<dTotalVal>62.49</dTotalVal>", w.GetRequestXml)
         Assert.Contains("<szMediaDesc>Visa</szMediaDesc>", w.GetRequestXml)
         Assert.Contains("AddRoomSettleMentResponse", w.GetResponseXml)
+    End Sub
+
+    <Fact>
+    Public Sub J20_TableReservations()
+        Dim w As New cPosLinkTableResSoapRequests
+        w.Url = StandIn.Url("PosLinkTableResService.asmx")
+        Assert.Equal(0, w.GetLiveResBookings("K1", 15, 12, 2026).m_iBookings)
+        Assert.Contains("<iBusDay>15</iBusDay><iBusMonth>12</iBusMonth><iBusYear>2026</iBusYear>", w.GetRequestXml)
+        Assert.False(w.GetBookingInfo("K1", "BK-1").m_bCustomerFound)
+        Assert.Contains("<szBookingRef>BK-1</szBookingRef>", w.GetRequestXml)
+        Assert.False(w.SetCheckInStatus("K1", "BK-1", 12, 15, 12, 2026, 19, 30, TR.eCheckInStatus.None, 0).m_bError)
+        Assert.Contains("<lTableNo>12</lTableNo>", w.GetRequestXml)
+        Assert.NotNull(w.GetCashedOffTables("K1", 15, 12, 2026, TR.eNumCashedOffTablesType.None))
+        Assert.Contains("<eType>None</eType>", w.GetRequestXml)
+        Assert.Contains("GetCashedOffTablesResponse", w.GetResponseXml)
     End Sub
 
 End Class
