@@ -153,6 +153,8 @@ Public Module SoapHost
                 objRequest = objImporter.ImportMembersMapping(objOp.m_szRequestName, objOp.m_szRequestNs, arrIn.ToArray(), objOp.m_bWrapped)
                 objResponse = objImporter.ImportMembersMapping(objOp.m_szResponseName, objOp.m_szResponseNs, arrOut.ToArray(), objOp.m_bWrapped)
             End If
+            objRequest.SetKey(objOp.m_szAction & ":Request")
+            objResponse.SetKey(objOp.m_szAction & ":Response")
             Dim arrSerializers() As XmlSerializer = XmlSerializer.FromMappings(New XmlMapping() {objRequest, objResponse})
             objOp.m_objResponse = arrSerializers(1)
             objOp.m_objRequest = arrSerializers(0)
@@ -207,6 +209,7 @@ Public Module SoapHost
             Prepare(objOp)
             Reply(objContext, 200, "text/xml; charset=utf-8", Answer(objOp, objBody, objHeader))
         Catch ex As Exception
+            Console.Error.WriteLine(ex.ToString())
             Try
                 Reply(objContext, 500, "text/xml; charset=utf-8", Fault("s:Server", ex.GetBaseException().Message))
             Catch
@@ -263,7 +266,12 @@ Public Module SoapHost
 
     ''' <summary>Reads the request's parameters and writes the response envelope computed from them.</summary>
     Private Function Answer(objOp As cOperation, objBody As XmlElement, objHeader As XmlElement) As String
-        Dim objReader As New XmlNodeReader(objBody)
+        ' A text reader from the envelope down: prefixes declared on it (xsi, xsd, soapenc) resolve,
+        ' and the names it returns are atomized as the serializer's generated reader expects.
+        Dim objReader As XmlReader = XmlReader.Create(New StringReader(objBody.OwnerDocument.OuterXml))
+        objReader.MoveToContent()
+        objReader.ReadStartElement()
+        If objReader.MoveToContent() = XmlNodeType.Element AndAlso objReader.LocalName = "Header" Then objReader.Skip()
         objReader.MoveToContent()
         objReader.ReadStartElement()
         objReader.MoveToContent()
