@@ -227,8 +227,10 @@ Public Module SoapHost
         Dim arrFound As List(Of cOperation)
         If szAction.Length > 0 Then
             arrFound = Operations().Where(Function(o) o.m_szAction = szAction).ToList()
-        Else
+        ElseIf objFirst IsNot Nothing Then
             arrFound = Operations().ToList()
+        Else
+            Return Nothing
         End If
         If objFirst IsNot Nothing AndAlso (arrFound.Count > 1 OrElse szAction.Length = 0) Then
             Dim arrByElement = arrFound.Where(Function(o) Matches(o, objFirst)).ToList()
