@@ -457,6 +457,20 @@ Namespace EposFileImportService
             Me.UpdateCallSys_HeadOfficeAsync(lCompany_ID, szCompany_Name, eOperation, Nothing)
         End Sub
         
+        Public Overloads Sub UpdateCallSys_HeadOfficeAsync(ByVal lCompany_ID As Long, ByVal szCompany_Name As String, ByVal eOperation As eDatabaseOperation, ByVal userState As Object)
+            If (Me.UpdateCallSys_HeadOfficeOperationCompleted Is Nothing) Then
+                Me.UpdateCallSys_HeadOfficeOperationCompleted = AddressOf Me.OnUpdateCallSys_HeadOfficeOperationCompleted
+            End If
+            Me.InvokeAsync("UpdateCallSys_HeadOffice", New Object() {lCompany_ID, szCompany_Name, eOperation}, Me.UpdateCallSys_HeadOfficeOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnUpdateCallSys_HeadOfficeOperationCompleted(ByVal arg As Object)
+            If (Not (Me.UpdateCallSys_HeadOfficeCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent UpdateCallSys_HeadOfficeCompleted(Me, New UpdateCallSys_HeadOfficeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
     End Class
     
 End Namespace
