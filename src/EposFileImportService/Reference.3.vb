@@ -911,8 +911,7 @@ Namespace EposFileImportService
         Private m_bDblHeightField As Boolean
         
         ''' <summary>
-        ''' enumPrinterJustify is not defined in this code, and an unknown justify name in the XML
-        ''' fails the read.
+        ''' An unknown enumPrinterJustify name in the XML fails the read.
         ''' </summary>
         Private m_eJustifyField As enumPrinterJustify
         
