@@ -1,0 +1,30 @@
+Imports SoapApis.SoapApis
+Imports SoapApis.LorriVanWebService
+
+' J10 HTNG charge posting, reservations, ping and config info (cLorriVanSoapRequests over HTNG_Interface).
+Public Class LorriVanTests
+
+    <Fact>
+    Public Sub J10_PostChargeReservationsPingConfig()
+        Dim w As New cLorriVanSoapRequests
+        w.Url = StandIn.Url("htng/HTNG_Interface.svc")
+
+        Assert.IsType(Of HTNG_ChargePostingRS)(w.PostCharge(New HTNG_ChargePostingRQ))
+        Assert.Contains("<soap:Body><HTNG_ChargePostingRQ xmlns=""http://www.opentravel.org/OTA/2003/05"" /></soap:Body>", w.GetRequestXml)
+        Assert.Contains("<HTNG_ChargePostingRS xmlns=""http://www.opentravel.org/OTA/2003/05"" />", w.GetResponseXml)
+
+        Assert.IsType(Of OTA_ResRetrieveRS)(w.RetrieveReservations(New OTA_ReadRQ))
+        Assert.Contains("<OTA_ResRetrieveRS xmlns=""http://www.opentravel.org/OTA/2003/05"" />", w.GetResponseXml)
+
+        Assert.IsType(Of OTA_PingRS)(w.CheckReadiness(New OTA_PingRQ))
+        Assert.Contains("<OTA_PingRS xmlns=""http://www.opentravel.org/OTA/2003/05"" />", w.GetResponseXml)
+
+        Assert.IsType(Of GetConfigInfoResponse)(w.GetConfigInfo(New GetConfigInfoRequest))
+        Assert.Contains("<GetConfigInfoResponse xmlns=""http://htng.org/PWS/2008B/FoodBevOrdering/Types"" />", w.GetResponseXml)
+
+        Dim objRequest As New GetTransactionRequest With {.LocationRef = "L1", .TransactionGUID = "T1", .ReturnFacsimile = True}
+        Assert.IsType(Of GetTransactionResponse)(w.GetTransaction(objRequest))
+        Assert.Contains("<GetTransactionRequest ReturnFacsimile=""true"" xmlns=""http://htng.org/PWS/2008B/FoodBevOrdering/Types""><LocationRef>L1</LocationRef><TransactionGUID>T1</TransactionGUID></GetTransactionRequest>", w.GetRequestXml)
+    End Sub
+
+End Class
