@@ -328,6 +328,8 @@ Public Module SoapHost
     Private Function NewInstance(objType As Type) As Object
         If objType Is GetType(String) Then Return String.Empty
         If objType.IsArray Then Return Array.CreateInstance(objType.GetElementType(), 0)
+        ' An XmlNode result gets a new empty element, the plainest node there is.
+        If GetType(XmlNode).IsAssignableFrom(objType) Then Return New XmlDocument().CreateElement(objType.Name)
         If objType.IsAbstract OrElse objType.IsInterface Then Return Nothing
         If Nullable.GetUnderlyingType(objType) IsNot Nothing Then Return Nothing
         If objType.IsValueType Then Return Activator.CreateInstance(objType)

@@ -68,7 +68,7 @@ Public Class LoyaltyHostsTests
     Public Sub J25_SydeDexMemberSaleReward()
         Dim w As New cSydeDexSoapRequests
         w.Url = StandIn.Url("StandardLoyaltyWS.asmx")
-        w.GetMemberV1("TOK", "TR1", "S1", "CARD1", "1", "2", "2026-12-15T10:00:00")
+        Assert.NotNull(w.GetMemberV1("TOK", "TR1", "S1", "CARD1", "1", "2", "2026-12-15T10:00:00"))
         Assert.Contains("<cardNumber>CARD1</cardNumber>", w.GetRequestXml)
         w.ProcessSaleV1("TOK", "TR2", "S1", "N", "N", "CARD1", "1", "2", "3", "2026-12-15T10:00:00", "99", "10.00", "0", "10.00", "S", "CASH", "0", "", "0", "", "", "", "")
         Assert.Contains("ProcessSaleV1Response", w.GetResponseXml)
