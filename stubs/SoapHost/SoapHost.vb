@@ -263,8 +263,10 @@ Public Module SoapHost
 
     ''' <summary>Reads the request's parameters and writes the response envelope computed from them.</summary>
     Private Function Answer(objOp As cOperation, objBody As XmlElement, objHeader As XmlElement) As String
-        Dim objReader As New XmlNodeReader(objBody)
-        objReader.MoveToContent()
+        ' Read as text: Mono's XmlNodeReader does not resolve prefixes declared above the Body
+        ' (xsi:type="xsd:string" in rpc/encoded requests), so encoded strings failed to read.
+        Dim objReader As XmlReader = XmlReader.Create(New StringReader(objBody.OwnerDocument.OuterXml))
+        objReader.ReadToFollowing(objBody.LocalName, objBody.NamespaceURI)
         objReader.ReadStartElement()
         objReader.MoveToContent()
         Dim arrIn() As Object
