@@ -78,6 +78,97 @@ Namespace LorriVanWebService
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://htng.org/PWS/2008B/FoodBevOrdering/Types")>  _
     Partial Public Class GetConfigInfoResponse
+
+        Private generalParameterDefinitionField() As GeneralParameterDefinition
+
+        Private availableLanguageField() As AvailableLanguage
+
+        Private orderTypeDefinitionField() As OrderTypeDefinition
+
+        Private tenderDefinitionField() As TenderDefinition
+
+        Private serviceChargeDefinitionField() As ServiceChargeDefinition
+
+        Private discountPromotionDefinitionField() As DiscountPromotionDefinition
+
+        Private menuItemDefinitionField() As MenuItemDefinition
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("GeneralParameterDefinition")>  _
+        Public Property GeneralParameterDefinition() As GeneralParameterDefinition()
+            Get
+                Return Me.generalParameterDefinitionField
+            End Get
+            Set
+                Me.generalParameterDefinitionField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("AvailableLanguage")>  _
+        Public Property AvailableLanguage() As AvailableLanguage()
+            Get
+                Return Me.availableLanguageField
+            End Get
+            Set
+                Me.availableLanguageField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("OrderTypeDefinition")>  _
+        Public Property OrderTypeDefinition() As OrderTypeDefinition()
+            Get
+                Return Me.orderTypeDefinitionField
+            End Get
+            Set
+                Me.orderTypeDefinitionField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("TenderDefinition")>  _
+        Public Property TenderDefinition() As TenderDefinition()
+            Get
+                Return Me.tenderDefinitionField
+            End Get
+            Set
+                Me.tenderDefinitionField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("ServiceChargeDefinition")>  _
+        Public Property ServiceChargeDefinition() As ServiceChargeDefinition()
+            Get
+                Return Me.serviceChargeDefinitionField
+            End Get
+            Set
+                Me.serviceChargeDefinitionField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("DiscountPromotionDefinition")>  _
+        Public Property DiscountPromotionDefinition() As DiscountPromotionDefinition()
+            Get
+                Return Me.discountPromotionDefinitionField
+            End Get
+            Set
+                Me.discountPromotionDefinitionField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("MenuItemDefinition")>  _
+        Public Property MenuItemDefinition() As MenuItemDefinition()
+            Get
+                Return Me.menuItemDefinitionField
+            End Get
+            Set
+                Me.menuItemDefinitionField = value
+            End Set
+        End Property
     End Class
 
     '''<remarks/>
@@ -141,6 +232,173 @@ Namespace LorriVanWebService
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.opentravel.org/OTA/2003/05")>  _
     Partial Public Class OTA_ReadRQ
+
+        Private readRequestsField As OTA_ReadRQReadRequests
+
+        '''<remarks/>
+        Public Property ReadRequests() As OTA_ReadRQReadRequests
+            Get
+                Return Me.readRequestsField
+            End Get
+            Set
+                Me.readRequestsField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.opentravel.org/OTA/2003/05")>  _
+    Partial Public Class OTA_ReadRQReadRequests
+
+        Private airReadRequestField() As OTA_ReadRQReadRequestsAirReadRequest
+
+        Private cruiseReadRequestField() As OTA_ReadRQReadRequestsCruiseReadRequest
+
+        Private globalReservationReadRequestField() As OTA_ReadRQReadRequestsGlobalReservationReadRequest
+
+        Private golfReadRequestField() As OTA_ReadRQReadRequestsGolfReadRequest
+
+        Private hotelReadRequestField() As OTA_ReadRQReadRequestsHotelReadRequest
+
+        Private pkgReadRequestField() As OTA_ReadRQReadRequestsPkgReadRequest
+
+        Private profileReadRequestField() As OTA_ReadRQReadRequestsProfileReadRequest
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("AirReadRequest")>  _
+        Public Property AirReadRequest() As OTA_ReadRQReadRequestsAirReadRequest()
+            Get
+                Return Me.airReadRequestField
+            End Get
+            Set
+                Me.airReadRequestField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("CruiseReadRequest")>  _
+        Public Property CruiseReadRequest() As OTA_ReadRQReadRequestsCruiseReadRequest()
+            Get
+                Return Me.cruiseReadRequestField
+            End Get
+            Set
+                Me.cruiseReadRequestField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("GlobalReservationReadRequest")>  _
+        Public Property GlobalReservationReadRequest() As OTA_ReadRQReadRequestsGlobalReservationReadRequest()
+            Get
+                Return Me.globalReservationReadRequestField
+            End Get
+            Set
+                Me.globalReservationReadRequestField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("GolfReadRequest")>  _
+        Public Property GolfReadRequest() As OTA_ReadRQReadRequestsGolfReadRequest()
+            Get
+                Return Me.golfReadRequestField
+            End Get
+            Set
+                Me.golfReadRequestField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("HotelReadRequest")>  _
+        Public Property HotelReadRequest() As OTA_ReadRQReadRequestsHotelReadRequest()
+            Get
+                Return Me.hotelReadRequestField
+            End Get
+            Set
+                Me.hotelReadRequestField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("PkgReadRequest")>  _
+        Public Property PkgReadRequest() As OTA_ReadRQReadRequestsPkgReadRequest()
+            Get
+                Return Me.pkgReadRequestField
+            End Get
+            Set
+                Me.pkgReadRequestField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("ProfileReadRequest")>  _
+        Public Property ProfileReadRequest() As OTA_ReadRQReadRequestsProfileReadRequest()
+            Get
+                Return Me.profileReadRequestField
+            End Get
+            Set
+                Me.profileReadRequestField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.opentravel.org/OTA/2003/05")>  _
+    Partial Public Class OTA_ReadRQReadRequestsAirReadRequest
+
+        Private queueInfoField As OTA_ReadRQReadRequestsAirReadRequestQueueInfo
+
+        Private dateField As OTA_ReadRQReadRequestsAirReadRequestDate
+
+        '''<remarks/>
+        Public Property QueueInfo() As OTA_ReadRQReadRequestsAirReadRequestQueueInfo
+            Get
+                Return Me.queueInfoField
+            End Get
+            Set
+                Me.queueInfoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property [Date]() As OTA_ReadRQReadRequestsAirReadRequestDate
+            Get
+                Return Me.dateField
+            End Get
+            Set
+                Me.dateField = value
+            End Set
+        End Property
+    End Class
+
+    '''<remarks/>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0"),  _
+     System.SerializableAttribute(),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="http://www.opentravel.org/OTA/2003/05")>  _
+    Partial Public Class OTA_ReadRQReadRequestsAirReadRequestQueueInfo
+
+        Private queueField() As OTA_ReadRQReadRequestsAirReadRequestQueueInfoQueue
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("Queue")>  _
+        Public Property Queue() As OTA_ReadRQReadRequestsAirReadRequestQueueInfoQueue()
+            Get
+                Return Me.queueField
+            End Get
+            Set
+                Me.queueField = value
+            End Set
+        End Property
     End Class
 
     '''<remarks/>
@@ -277,6 +535,82 @@ Namespace LorriVanWebService
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.opentravel.org/OTA/2003/05")>  _
     Partial Public Class CruiseGuestDetailType
+
+        Private loyaltyInfoField() As CruiseGuestDetailTypeLoyaltyInfo
+
+        Private linkedTravelerField() As CruiseGuestDetailTypeLinkedTraveler
+
+        Private selectedDiningField As CruiseGuestDetailTypeSelectedDining
+
+        Private selectedInsuranceField As CruiseGuestDetailTypeSelectedInsurance
+
+        Private airAccommodationsField() As ArrayOfCruiseGuestDetailTypeAirAccommodationAirAccommodation
+
+        Private selectedPackagesField() As ArrayOfCruiseGuestDetailTypeSelectedPackageSelectedPackage
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("LoyaltyInfo")>  _
+        Public Property LoyaltyInfo() As CruiseGuestDetailTypeLoyaltyInfo()
+            Get
+                Return Me.loyaltyInfoField
+            End Get
+            Set
+                Me.loyaltyInfoField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("LinkedTraveler")>  _
+        Public Property LinkedTraveler() As CruiseGuestDetailTypeLinkedTraveler()
+            Get
+                Return Me.linkedTravelerField
+            End Get
+            Set
+                Me.linkedTravelerField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property SelectedDining() As CruiseGuestDetailTypeSelectedDining
+            Get
+                Return Me.selectedDiningField
+            End Get
+            Set
+                Me.selectedDiningField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        Public Property SelectedInsurance() As CruiseGuestDetailTypeSelectedInsurance
+            Get
+                Return Me.selectedInsuranceField
+            End Get
+            Set
+                Me.selectedInsuranceField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlArrayItemAttribute("AirAccommodation", IsNullable:=false)>  _
+        Public Property AirAccommodations() As ArrayOfCruiseGuestDetailTypeAirAccommodationAirAccommodation()
+            Get
+                Return Me.airAccommodationsField
+            End Get
+            Set
+                Me.airAccommodationsField = value
+            End Set
+        End Property
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlArrayItemAttribute("SelectedPackage", IsNullable:=false)>  _
+        Public Property SelectedPackages() As ArrayOfCruiseGuestDetailTypeSelectedPackageSelectedPackage()
+            Get
+                Return Me.selectedPackagesField
+            End Get
+            Set
+                Me.selectedPackagesField = value
+            End Set
+        End Property
     End Class
 
     '''<remarks/>
@@ -331,6 +665,19 @@ Namespace LorriVanWebService
      System.ComponentModel.DesignerCategoryAttribute("code"),  _
      System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://www.opentravel.org/OTA/2003/05")>  _
     Partial Public Class GuestCountType
+
+        Private guestCountField() As GuestCountTypeGuestCount
+
+        '''<remarks/>
+        <System.Xml.Serialization.XmlElementAttribute("GuestCount")>  _
+        Public Property GuestCount() As GuestCountTypeGuestCount()
+            Get
+                Return Me.guestCountField
+            End Get
+            Set
+                Me.guestCountField = value
+            End Set
+        End Property
     End Class
 
     '''<remarks/>

@@ -13,7 +13,12 @@ Public Class LorriVanTests
         Assert.Contains("<soap:Body><HTNG_ChargePostingRQ xmlns=""http://www.opentravel.org/OTA/2003/05"" /></soap:Body>", w.GetRequestXml)
         Assert.Contains("<HTNG_ChargePostingRS xmlns=""http://www.opentravel.org/OTA/2003/05"" />", w.GetResponseXml)
 
-        Assert.IsType(Of OTA_ResRetrieveRS)(w.RetrieveReservations(New OTA_ReadRQ))
+        Dim objHotel As New OTA_ReadRQReadRequestsHotelReadRequest With {.HotelCode = "H1", .UserID = New OTA_ReadRQReadRequestsHotelReadRequestUserID With {.PinNumber = "1234"}}
+        Dim objQueue As New OTA_ReadRQReadRequestsAirReadRequestQueueInfoQueue With {.QueueNumber = "0012"}
+        Dim objAir As New OTA_ReadRQReadRequestsAirReadRequest With {.QueueInfo = New OTA_ReadRQReadRequestsAirReadRequestQueueInfo With {.Queue = {objQueue}}}
+        Dim objReadRQ As New OTA_ReadRQ With {.ReadRequests = New OTA_ReadRQReadRequests With {.AirReadRequest = {objAir}, .HotelReadRequest = {objHotel}}}
+        Assert.IsType(Of OTA_ResRetrieveRS)(w.RetrieveReservations(objReadRQ))
+        Assert.Contains("<ReadRequests><AirReadRequest><QueueInfo><Queue QueueNumber=""0012"" /></QueueInfo></AirReadRequest><HotelReadRequest HotelCode=""H1""><UserID PinNumber=""1234"" /></HotelReadRequest></ReadRequests>", w.GetRequestXml)
         Assert.Contains("<OTA_ResRetrieveRS xmlns=""http://www.opentravel.org/OTA/2003/05"" />", w.GetResponseXml)
 
         Assert.IsType(Of OTA_PingRS)(w.CheckReadiness(New OTA_PingRQ))
