@@ -314,7 +314,7 @@ Namespace QuinyxWebService
         End Sub
         
         '''<remarks/>
-        <System.Web.Services.Protocols.SoapRpcMethodAttribute("uri:FlexForce/GetSections", RequestNamespace:="uri:FlexForce", ResponseNamespace:="uri:FlexForce")>  _
+        <System.Web.Services.Protocols.SoapRpcMethodAttribute("uri:FlexForce/UpdateSections", RequestNamespace:="uri:FlexForce", ResponseNamespace:="uri:FlexForce")>  _
         Public Function wsdlUpdateSections(ByVal apiKey As String, ByVal sections() As Section) As <System.Xml.Serialization.SoapElementAttribute("return")> Section()
             ' The sections array is sent whole, and the array the service returns is handed back
             ' as is. Callers should use the returned array rather than assume the one they passed
