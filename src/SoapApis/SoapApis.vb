@@ -356,10 +356,12 @@ Public Class cCylanixSoapRequests
 
             'Load
             Try
-                ' A load failure is swallowed here, so both the logged response and the reader
-                ' returned below are built from whatever the document holds after the failed load.
+                ' A load failure is passed on to the caller with its original cause, so nothing is
+                ' logged or returned from a partly loaded document.
                 objDoc.Load(objReader)
             Catch ex As Exception
+                m_sResponse = String.Empty
+                Throw
             End Try
 
             Dim writer As StringWriter = New StringWriter
@@ -447,7 +449,7 @@ Public Class cCylanixSoapRequests
                 CType(m_objHttp, HttpWebRequest).KeepAlive = m_bKeepAlive
                 CType(m_objHttp, HttpWebRequest).SendChunked = m_bSendChunked
 
-                If m_szAuthHeader.Length > 0 Then
+                If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         ' AuthHeader must already hold the encoded Basic credentials, because
                         ' nothing encodes it here. If adding the header fails, the request goes
@@ -841,10 +843,12 @@ Public Class cLiveStoreSoapRequests
 
             'Load
             Try
-                ' A load failure is swallowed, as in cCylanixService, and the document is used as it
-                ' stands.
+                ' A load failure is passed on to the caller, as in cCylanixService, and the document
+                ' is not used.
                 objDoc.Load(objReader)
             Catch ex As Exception
+                m_sResponse = String.Empty
+                Throw
             End Try
 
             Dim writer As StringWriter = New StringWriter
@@ -923,7 +927,7 @@ Public Class cLiveStoreSoapRequests
                 CType(m_objHttp, HttpWebRequest).KeepAlive = m_bKeepAlive
                 CType(m_objHttp, HttpWebRequest).SendChunked = m_bSendChunked
 
-                If m_szAuthHeader.Length > 0 Then
+                If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         ' AuthHeader must already be encoded; a failed add sends the request
                         ' without credentials.
