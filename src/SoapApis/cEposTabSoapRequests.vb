@@ -270,14 +270,15 @@ Public Class cEposTabSoapRequests
         Protected Overrides Function GetReaderForMessage(ByVal message As System.Web.Services.Protocols.SoapClientMessage, ByVal bufferSize As Integer) As XmlReader
 
             ' The whole response is read into memory here, so the reader handed back works over a
-            ' string, not the network stream. If loading fails, the document stays empty and both
-            ' the logged copy and the parsed text come out empty.
+            ' string, not the network stream. If loading fails, the logged copy is cleared and the
+            ' load error is passed on to the caller.
             Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
             Dim objDoc As New XmlDocument()
             Try
                 objDoc.Load(objXmlReader)
             Catch objException As Exception
-                'squash
+                m_sResponse = String.Empty
+                Throw
             End Try
 
             ' This indented copy is taken before the header is removed, so GetResponseXml still
@@ -351,7 +352,7 @@ Public Class cEposTabSoapRequests
 
                 ' The value is sent as given after "Basic ", so it must already be the encoded
                 ' credentials. If adding the header fails, the request goes out without it.
-                If (Me.m_szAuthHeader.Length > 0) Then
+                If (Not String.IsNullOrEmpty(Me.m_szAuthHeader)) Then
                     Try
                         CType(request, HttpWebRequest).Headers.Add("Authorization", "Basic " & Me.m_szAuthHeader)
                     Catch ex As Exception
