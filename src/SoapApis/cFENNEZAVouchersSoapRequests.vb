@@ -260,6 +260,8 @@ Public Class cFENNEZAVouchersSoapRequests
             Try
 				objXmlDocument.Load(objReader)
 			Catch objException As Exception
+				Me.m_sResponse = String.Empty
+				Throw
 
 			End Try
 			
@@ -328,10 +330,9 @@ Public Class cFENNEZAVouchersSoapRequests
 				DirectCast(GetWebRequest, HttpWebRequest).SendChunked = Me.m_bSendChunked
 				
 				'Conditionally add the Basic Authentication Header with our username|password
-				If Me.m_szAuthHeader.Length > 0 Then
+				If Not String.IsNullOrEmpty(Me.m_szAuthHeader) Then
 					' The value is sent after "Basic " unchanged, so it must already be the Base64
-					' credential. AuthHeader must not be Nothing, because the Length check above
-					' would throw while the request is being built.
+					' credential. Nothing, like an empty value, sends no Authorization header.
 					Try
 						DirectCast(GetWebRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " & Me.m_szAuthHeader)
 					Catch objException As Exception
