@@ -36,8 +36,8 @@ Namespace SoapApis
 
                     ' An empty value means no Authorization header is sent. The value goes out as
                     ' it stands after "Basic ", so it must already be the Base64 form of
-                    ' user:password. It must not be Nothing, because Length is read here.
-                    If m_szAuthHeader.Length > 0 Then
+                    ' user:password. Nothing is treated the same as an empty value.
+                    If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                         Try
                             ' If adding the header throws, the error is swallowed and the request
                             ' is still sent without it.

@@ -58,9 +58,9 @@ Public Class FileImportTests
         Assert.Null(s.Request(s.Url).Headers("Authorization"))
         s.AuthHeader = "dXNlcjpwYXNz"
         Assert.Equal("Basic dXNlcjpwYXNz", s.Request(s.Url).Headers("Authorization"))
-        ' Nothing is not allowed: its Length is read on every request.
+        ' Nothing, like an empty value, sends no Authorization header.
         s.AuthHeader = Nothing
-        Assert.Throws(Of NullReferenceException)(Function() s.ServiceTest("C1", "L1", 3, "", ""))
+        Assert.Null(s.Request(s.Url).Headers("Authorization"))
 
         Dim w As cFileImportSoapRequests = NewWrapper()
         w.Dispose()
