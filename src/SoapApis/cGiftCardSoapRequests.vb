@@ -289,6 +289,8 @@ Public Class cGiftCardSoapRequests
             Try
 				objXmlDocument.Load(objReader)
 			Catch objException As Exception
+				Me.m_sResponse = String.Empty
+				Throw
 
 			End Try
 			
@@ -355,12 +357,11 @@ Public Class cGiftCardSoapRequests
 				DirectCast(GetWebRequest, HttpWebRequest).SendChunked = Me.m_bSendChunked
 				
 				'Conditionally add the Basic Authentication Header with our username|password
-				If Me.m_szAuthHeader.Length > 0 Then
+				If Not String.IsNullOrEmpty(Me.m_szAuthHeader) Then
 					Try
 						' The value goes after "Basic " as given, so it must already be
-						' Base64-encoded. Setting AuthHeader to Nothing makes the Length check
-						' above throw when the request is created. An empty string sends no
-						' Authorization header.
+						' Base64-encoded. An empty string or Nothing sends no Authorization
+						' header.
 						DirectCast(GetWebRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " & Me.m_szAuthHeader)
 					Catch objException As Exception
 
