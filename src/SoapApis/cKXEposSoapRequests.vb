@@ -224,13 +224,14 @@ Namespace SoapApis
                 Dim objReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
 
                 ' Loading consumes the base reader, so the body is handed on through a new reader
-                ' over the buffered text. If loading fails, the document stays empty, the captured
-                ' response is empty, and the returned reader has no content.
+                ' over the buffered text. If loading fails, the parse error is passed on to the
+                ' caller.
                 Dim objXmlDoc As New XmlDocument()
                 Try
                     objXmlDoc.Load(objReader)
                 Catch ex As Exception
-
+                    m_sResponse = String.Empty
+                    Throw
                 End Try
 
                 Dim objStringWriter As New StringWriter()
@@ -297,9 +298,8 @@ Namespace SoapApis
                     DirectCast(objWebRequest, HttpWebRequest).KeepAlive = m_bKeepAlive
                     DirectCast(objWebRequest, HttpWebRequest).SendChunked = m_bSendChunked
                     ' The value goes after "Basic " exactly as given, so it must already be the
-                    ' encoded credentials. An empty value sends no Authorization header. It must
-                    ' not be Nothing, because its length is read on every request.
-                    If m_szAuthHeader.Length > 0 Then
+                    ' encoded credentials. An empty value or Nothing sends no Authorization header.
+                    If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                         Try
                             DirectCast(objWebRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                         Catch ex As Exception
