@@ -242,11 +242,12 @@ Public Class cLorriVanSoapRequests
 			Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(Message, bufferSize)
 			' Load it as a document
 			Dim objXmlDocument As New XmlDocument()
-			' If loading fails, the error is swallowed and the document stays empty. The buffer
-			' below is then empty and the returned reader has no content.
+			' If loading fails, the error is passed on to the caller.
 			Try
 				objXmlDocument.Load(objXmlReader)
 			Catch ex As Exception
+				m_sResponse = String.Empty
+				Throw
 			End Try
 			' Create the string
 			Dim objStringWriter As New StringWriter()
@@ -318,10 +319,10 @@ Public Class cLorriVanSoapRequests
 			If Not objWebRequest Is Nothing AndAlso TypeOf objWebRequest Is HttpWebRequest Then
 				CType(objWebRequest, HttpWebRequest).KeepAlive = m_bKeepAlive
 				CType(objWebRequest, HttpWebRequest).SendChunked = m_bSendChunked
-                ' AuthHeader must not be Nothing. An empty string sends no Authorization header.
+                ' An empty string or Nothing sends no Authorization header.
                 ' The value is sent after "Basic " exactly as given, so it must already be
                 ' encoded.
-                If m_szAuthHeader.Length > 0 Then
+                If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         CType(objWebRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                     Catch ex As Exception
