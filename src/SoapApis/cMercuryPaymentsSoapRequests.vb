@@ -257,7 +257,7 @@ Namespace SoapApis
 
             ''' <summary>
             ''' Loading the full response first lets it be captured before deserialization. A load
-            ''' error is swallowed, which leaves an empty capture and an empty reader for the proxy.
+            ''' error clears the capture and is thrown on to the caller.
             ''' </summary>
             Protected Overrides Function GetReaderForMessage(ByVal message As SoapClientMessage, ByVal bufferSize As Integer) As System.Xml.XmlReader
                 Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
@@ -266,7 +266,8 @@ Namespace SoapApis
                 Try
                     objXmlDoc.Load(objXmlReader)
                 Catch ex As Exception
-
+                    m_sResponse = String.Empty
+                    Throw
                 End Try
 
                 Dim objStringWriter As New StringWriter
@@ -333,7 +334,7 @@ Namespace SoapApis
 
                     ' The value is appended to "Basic " without encoding, so it must already be
                     ' the encoded credentials. An empty value means no header is sent.
-                    If (m_szAuthHeader.Length > 0) Then
+                    If (Not String.IsNullOrEmpty(m_szAuthHeader)) Then
                         Try
                             CType(oRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                         Catch ex As Exception
