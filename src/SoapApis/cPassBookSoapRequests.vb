@@ -256,12 +256,12 @@ Public Class cPassBookSoapRequests
       ' With no resolver, DTDs and external entities named in the response are never fetched.
       xmlDoc.XmlResolver = Nothing
 
-      ' A load failure is swallowed and the document stays empty. GetResponseXml then returns an
-      ' empty string and the deserializer gets an empty reader.
+      ' A load failure is passed on to the caller with its original cause.
       Try
         xmlDoc.Load(objReader)
       Catch ex As Exception
-
+        m_sResponse = String.Empty
+        Throw
       End Try
 
       ' This indented copy is taken before header removal, so GetResponseXml still contains the
@@ -338,9 +338,9 @@ Public Class cPassBookSoapRequests
           DirectCast(objWebRequest, System.Net.HttpWebRequest).SendChunked = m_bSendChunked
 
           ' The value is sent verbatim after "Basic ", so it must already be the Base64 of
-          ' user:password. Empty sends no header, and Nothing makes Length throw. A failure to add
+          ' user:password. Empty or Nothing sends no header. A failure to add
           ' the header is ignored.
-          If (m_szAuthHeader.Length > 0) Then
+          If (Not String.IsNullOrEmpty(m_szAuthHeader)) Then
             Try
               DirectCast(objWebRequest, System.Net.HttpWebRequest).Headers.Add("Authorization", "Basic " + m_szAuthHeader)
 
