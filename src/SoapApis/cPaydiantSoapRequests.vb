@@ -280,12 +280,13 @@ Public Class cPaydiantSoapRequests
             ' entity.
             xmlDoc.XmlResolver = Nothing
 
-            ' If parsing fails, the error is swallowed and the document stays empty. The stored
-            ' response becomes empty and deserialization reads an empty string.
+            ' If parsing fails, the stored response is cleared and the parse error is passed on
+            ' to the caller.
             Try
                 xmlDoc.Load(objReader)
             Catch ex As Exception
-
+                m_sResponse = String.Empty
+                Throw
             End Try
 
             ' The response is captured before the header is cut, so GetResponseXml includes the
@@ -364,9 +365,9 @@ Public Class cPaydiantSoapRequests
                     DirectCast(objWebRequest, System.Net.HttpWebRequest).SendChunked = m_bSendChunked
 
                     ' The header value is "Basic " plus AuthHeader unchanged, so AuthHeader must
-                    ' already be Base64 of user:password. An empty value sends no header, and
-                    ' Nothing makes Length throw. An error while adding the header is ignored.
-                    If (m_szAuthHeader.Length > 0) Then
+                    ' already be Base64 of user:password. An empty value or Nothing sends no
+                    ' header. An error while adding the header is ignored.
+                    If (Not String.IsNullOrEmpty(m_szAuthHeader)) Then
                         Try
                             DirectCast(objWebRequest, System.Net.HttpWebRequest).Headers.Add("Authorization", "Basic " + m_szAuthHeader)
 
