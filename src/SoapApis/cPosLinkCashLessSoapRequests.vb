@@ -290,11 +290,11 @@ Public Class cPosLinkCashLessSoapRequests
             Dim objDoc As New XmlDocument
 
             Try
-                ' If loading fails, the document stays empty, so both the stored response and the
-                ' returned text are empty.
+                ' If loading fails, the load error is passed on to the caller.
                 objDoc.Load(objReader)
             Catch ex As Exception
-
+                m_sResponse = String.Empty
+                Throw
             End Try
 
 
@@ -387,7 +387,7 @@ Public Class cPosLinkCashLessSoapRequests
                 ' AuthHeader must already be the encoded Basic credential, because only "Basic "
                 ' is put in front of it. An empty value sends no Authorization header, and a
                 ' failed Add is ignored.
-                If (m_szAuthHeader.Length > 0) Then
+                If (Not String.IsNullOrEmpty(m_szAuthHeader)) Then
 
 
                     Try
