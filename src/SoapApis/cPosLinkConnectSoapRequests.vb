@@ -275,11 +275,11 @@ Public Class cPosLinkConnectSoapRequests
             Dim objDoc As New XmlDocument
 
             Try
-                ' A failed load leaves the document empty, so the stored response and the returned
-                ' text are empty.
+                ' A failed load is passed on to the caller with its original error.
                 objDoc.Load(objReader)
             Catch ex As Exception
-
+                m_sResponse = String.Empty
+                Throw
             End Try
 
 
@@ -358,7 +358,7 @@ Public Class cPosLinkConnectSoapRequests
                 objHttpWebRequest.KeepAlive = m_bKeepAlive
                 objHttpWebRequest.SendChunked = m_bSendChunked
 
-                If (m_szAuthHeader.Length > 0) Then
+                If (Not String.IsNullOrEmpty(m_szAuthHeader)) Then
 
 
                     Try
