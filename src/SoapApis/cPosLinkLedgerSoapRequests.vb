@@ -238,8 +238,7 @@ Public Class cPosLinkLedgerSoapRequests
 
         ''' <summary>
         ''' The reply is buffered in full so it can be kept as indented text in m_sResponse. If the
-        ''' load fails, the error is swallowed and the document stays empty. InnerXml is then empty
-        ''' and an empty reader is returned.
+        ''' load fails, the error is passed on to the caller.
         ''' </summary>
         Protected Overrides Function GetReaderForMessage(ByVal message As System.Web.Services.Protocols.SoapClientMessage, ByVal bufferSize As Integer) As Xml.XmlReader
             Dim objReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
@@ -247,6 +246,8 @@ Public Class cPosLinkLedgerSoapRequests
             Try
                 objXmlDoc.Load(objReader)
             Catch ex As Exception
+                m_sResponse = String.Empty
+                Throw
             End Try
             Dim objWriter As New IO.StringWriter
             Dim objXTW As New XmlTextWriter(objWriter)
@@ -313,7 +314,7 @@ Public Class cPosLinkLedgerSoapRequests
                 ' The value is placed after "Basic " exactly as given, so it must already be in
                 ' the encoded credential form that Basic authentication expects. If adding the
                 ' header fails, the request is sent without it.
-                If m_szAuthHeader.Length > 0 Then
+                If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         objHttpWebRequest.Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                     Catch ex As Exception
