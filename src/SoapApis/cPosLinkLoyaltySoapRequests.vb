@@ -236,11 +236,13 @@ Public Class cPosLinkLoyaltySoapRequests
 
             'read in using reader
             Dim objDoc As New XmlDocument
-            ' A response that fails to load is dropped without error; the document stays empty,
-            ' the recorded response becomes empty and the returned reader has no content.
+            ' A response that fails to load clears the recorded response, and the load error is
+            ' passed on to the caller.
             Try
                 objDoc.Load(objReader)
             Catch ex As Exception
+                m_sResponse = String.Empty
+                Throw
             End Try
 
             'write out using writer
@@ -329,9 +331,8 @@ Public Class cPosLinkLoyaltySoapRequests
                 DirectCast(objWebRequest, HttpWebRequest).SendChunked = m_bSendChunked
 
                 ' AuthHeader must hold the already encoded credentials, since it is appended after
-                ' "Basic " as is. An empty string sends no Authorization header; Nothing would
-                ' fail on .Length.
-                If m_szAuthHeader.Length > 0 Then
+                ' "Basic " as is. An empty string or Nothing sends no Authorization header.
+                If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     ' If the header cannot be added, the request still goes out, without
                     ' authorization.
                     Try
