@@ -249,8 +249,7 @@ Public Class cPosLinkPlayLinkSoapRequests
             Return m_objXmlWriter
         End Function
         ''' <summary>
-        ''' A load failure is swallowed and leaves the document empty, so both the captured response
-        ''' and the returned reader are empty.
+        ''' A load failure is passed on to the caller, so no empty reader is returned in its place.
         ''' </summary>
         Protected Overrides Function GetReaderForMessage(message As SoapClientMessage, bufferSize As Integer) As XmlReader
             Dim m_xmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
@@ -258,7 +257,8 @@ Public Class cPosLinkPlayLinkSoapRequests
             Try
                 doc.Load(m_xmlReader)
             Catch ex As Exception
-
+                m_sResponse = String.Empty
+                Throw
             End Try
 
             ' This formatted text feeds GetResponseXml only and is not what gets deserialised.
@@ -321,7 +321,7 @@ Public Class cPosLinkPlayLinkSoapRequests
                 DirectCast(objWebRequest, HttpWebRequest).SendChunked = m_bSendChunked
                 ' A failure to add the header is swallowed and the call goes without
                 ' authorisation.
-                If m_szAuthHeader.Length > 0 Then
+                If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         DirectCast(objWebRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " + m_szAuthHeader)
                     Catch ex As Exception
