@@ -265,8 +265,7 @@ Public Class cPosLinkRoomSoapRequests
         End Function
         ''' <summary>
         ''' The whole response is buffered into a document so it can be kept as text and then handed
-        ''' back without its SOAP header. If loading throws, the error is swallowed and the document
-        ''' stays empty, giving an empty response string and a reader with no content.
+        ''' back without its SOAP header. If loading throws, the error is passed on to the caller.
         ''' </summary>
         Protected Overrides Function GetReaderForMessage(message As SoapClientMessage, bufferSize As Integer) As XmlReader
             Dim m_xmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
@@ -274,6 +273,8 @@ Public Class cPosLinkRoomSoapRequests
             Try
                 doc.Load(m_xmlReader)
             Catch ex As Exception
+                m_sResponse = String.Empty
+                Throw
 
             End Try
 
@@ -344,7 +345,7 @@ Public Class cPosLinkRoomSoapRequests
                 DirectCast(objWebRequest, HttpWebRequest).KeepAlive = m_bKeepAlive
                 DirectCast(objWebRequest, HttpWebRequest).SendChunked = m_bSendChunked
                 ' A failure to add the header is swallowed and the request is sent without it.
-                If m_szAuthHeader.Length > 0 Then
+                If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         DirectCast(objWebRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " + m_szAuthHeader)
                     Catch ex As Exception
