@@ -237,12 +237,13 @@ Namespace SoapApis
                 Dim objXmlReader As System.Xml.XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
                 Dim objXmlDoc As New System.Xml.XmlDocument
 
-                ' A failed Load is swallowed rather than raised here, and processing continues
-                ' with whatever the document holds.
+                ' A failed Load is raised here with its own error, so processing does not
+                ' continue with an empty document.
                 Try
                     objXmlDoc.Load(objXmlReader)
                 Catch ex As Exception
-
+                    m_sResponse = String.Empty
+                    Throw
                 End Try
 
                 Dim sw As New System.IO.StringWriter()
@@ -321,7 +322,7 @@ Namespace SoapApis
                     ' The value follows "Basic " unchanged, so it must already be the encoded
                     ' token. A failing Add is swallowed and the request goes out without the
                     ' header.
-                    If m_szAuthHeader.Length > 0 Then
+                    If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                         Try
                             CType(objWebRequest, System.Net.HttpWebRequest).Headers.Add("Authorization", "Basic " + m_szAuthHeader)
                         Catch ex As Exception
