@@ -267,12 +267,12 @@ Namespace SoapApis
                 Dim objXmlReader As System.Xml.XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
                 Dim objXmlDoc As New System.Xml.XmlDocument
 
-                ' A Load failure is swallowed, and the code goes on with whatever the document
-                ' holds.
+                ' A Load failure is passed on to the caller with its original cause.
                 Try
                     objXmlDoc.Load(objXmlReader)
                 Catch ex As Exception
-
+                    m_sResponse = String.Empty
+                    Throw
                 End Try
 
                 Dim sw As New System.IO.StringWriter()
@@ -350,7 +350,7 @@ Namespace SoapApis
 
                     ' "Basic " is prefixed to the stored value unchanged, so it must already be
                     ' encoded. If Add throws, the request is sent without the header.
-                    If m_szAuthHeader.Length > 0 Then
+                    If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                         Try
                             CType(objWebRequest, System.Net.HttpWebRequest).Headers.Add("Authorization", "Basic " + m_szAuthHeader)
                         Catch ex As Exception

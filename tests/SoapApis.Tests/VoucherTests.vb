@@ -67,6 +67,21 @@ Public Class VoucherTests
     End Sub
 
     <Fact>
+    Public Sub CutShortResponse_ParseErrorReachesCallerAndCaptureIsCleared()
+        Dim s As New cService
+        s.Url = StandIn.Url("PosLinkVoucherWebService.asmx")
+        Assert.NotNull(s.ServiceTest("K1"))
+        Assert.Contains("ServiceTestResponse", s.GetResponseXml)
+        Using objHost As New OneReply("<s:Envelope xmlns:s=""http://schemas.xmlsoap.org/soap/envelope/""><s:Body><ServiceTestResponse")
+            s.Url = objHost.Url
+            Dim ex As InvalidOperationException = Assert.Throws(Of InvalidOperationException)(Function() s.ServiceTest("K2"))
+            ' The reply's own parse error, where it is cut, and not a missing root.
+            Assert.Equal(1, Assert.IsType(Of System.Xml.XmlException)(ex.InnerException).LineNumber)
+        End Using
+        Assert.Equal("", s.GetResponseXml)
+    End Sub
+
+    <Fact>
     Public Sub Wrapper_ConnectionFailureReachesCaller()
         Dim w As New cPosLinkVoucherSoapRequests
         ' Nothing listens here, so the connection itself fails.
