@@ -60,10 +60,11 @@ Namespace SoapApis
                 Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
                 Dim objXmlDoc As New XmlDocument
                 Try
-                    ' If loading fails, the error is dropped and the rest of the method works on
-                    ' whatever the document holds.
+                    ' If loading fails, the load error is passed on to the caller.
                     objXmlDoc.Load(objXmlReader)
                 Catch ex As Exception
+                    m_sResponse = String.Empty
+                    Throw
                 End Try
 
                 ' Make Response Xml Pretty
@@ -125,7 +126,7 @@ Namespace SoapApis
                     If TypeOf (objWebRequest) Is HttpWebRequest Then
                         CType(objWebRequest, HttpWebRequest).KeepAlive = m_bKeepAlive
                         CType(objWebRequest, HttpWebRequest).SendChunked = m_bSendChunked
-                        If m_szAuthHeader.Length > 0 Then
+                        If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                             Try
                                 ' AuthHeader is sent exactly as given after "Basic ", with no
                                 ' encoding. If adding the header fails, the request goes out
