@@ -59,13 +59,13 @@ Public Class cRezlynxSoapRequests
         Protected Overrides Function GetReaderForMessage(message As SoapClientMessage, bufferSize As Integer) As XmlReader
             Dim objReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
             Dim objXmlDocument As New System.Xml.XmlDocument
-            ' If the body cannot be parsed, the exception is dropped and the document stays empty.
-            ' The captured response and the text handed to the reader below are then both empty
-            ' strings.
+            ' If the body cannot be parsed, the captured response is cleared and the parse error is
+            ' passed on to the caller.
             Try
                 Call objXmlDocument.Load(objReader)
             Catch ex As Exception
-
+                m_sResponse = String.Empty
+                Throw
             End Try
             Dim sWriter As New System.IO.StringWriter
             Dim xmlTextWriter As New XmlTextWriter(sWriter)
@@ -136,10 +136,10 @@ Public Class cRezlynxSoapRequests
                     httpWebRequest.KeepAlive = m_bKeepAlive
                     httpWebRequest.SendChunked = m_bSendChunked
 
-                    ' AuthHeader must never be set to Nothing, since its Length is read here. It
+                    ' A Nothing or empty AuthHeader sends no Authorization header. It
                     ' holds only the part after "Basic " (for HTTP Basic, the Base64 of
                     ' user:password); the scheme word is prefixed here on each request.
-                    If m_szAuthHeader.Length > 0 Then
+                    If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                         ' If adding the header throws, the exception is dropped and the request
                         ' goes out without it.
                         Try
