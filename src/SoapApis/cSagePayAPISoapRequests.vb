@@ -75,8 +75,8 @@ Namespace SoapApis
 
             ''' <summary>
             ''' The whole reply is read into a document before the proxy sees it. If parsing fails
-            ''' the error is swallowed and the document stays empty. GetResponseXml then returns an
-            ''' empty string, and the proxy is handed an empty reader.
+            ''' the error is passed on to the caller, and GetResponseXml then returns an empty
+            ''' string.
             ''' </summary>
             Protected Overrides Function GetReaderForMessage(ByVal message As System.Web.Services.Protocols.SoapClientMessage, ByVal bufferSize As Integer) As System.Xml.XmlReader
 
@@ -89,6 +89,8 @@ Namespace SoapApis
 
                 Catch theException As Exception
 
+                    m_sResponse = String.Empty
+                    Throw
 
                 End Try
 
@@ -166,7 +168,7 @@ Namespace SoapApis
                         ' The value is sent after "Basic ", so AuthHeader must hold the already
                         ' encoded credentials without the scheme word. If adding the header
                         ' throws, the error is swallowed and the request goes out without it.
-                        If m_szAuthHeader.Length > 0 Then
+                        If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                             Try
                                 CType(objReq, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                             Catch theException As Exception
