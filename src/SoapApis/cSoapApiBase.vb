@@ -38,7 +38,8 @@ Namespace SoapApis
 
                 Catch ex As Exception
 
-                    szReturn = ex.Message
+                    m_szLastException = ex.Message
+                    szReturn = String.Empty
 
                 End Try
 
@@ -227,15 +228,15 @@ Namespace SoapApis
 
             Dim bOk As Boolean = True
 
-            If szCompanyCode Is Nothing = False AndAlso Me.LastException.Length = 0 AndAlso szCompanyCode.Length = 0 Then
+            If szCompanyCode Is Nothing = False AndAlso szCompanyCode.Length = 0 Then
 
-                m_szLastException = "No Company Code Setup"
+                If Me.LastException.Length = 0 Then m_szLastException = "No Company Code Setup"
                 bOk = False
 
             End If
 
-            If szLocation Is Nothing = False AndAlso Me.LastException.Length = 0 AndAlso szLocation.Length = 0 Then
-                m_szLastException = "No Location Code Setup"
+            If szLocation Is Nothing = False AndAlso szLocation.Length = 0 Then
+                If Me.LastException.Length = 0 Then m_szLastException = "No Location Code Setup"
                 bOk = False
             End If
 
@@ -262,6 +263,10 @@ Namespace SoapApis
                     If iCount <> -1 Then
 
                         szDomain = Mid(szTemp, 1, iCount)
+
+                    Else
+
+                        szDomain = szTemp
 
                     End If
                 End If

@@ -47,10 +47,9 @@ Public Class BaseTests
         Dim b As New cSoapApiBase
         Assert.Equal("", b.Encrypt("", "12345678"))
         Assert.Equal("", b.Encrypt(Nothing, "12345678"))
-        ' A key under eight bytes makes DES throw; the message comes back instead of a cipher.
-        Dim szResult As String = b.Encrypt("hello", "abc")
-        Assert.NotEmpty(szResult)
-        Assert.ThrowsAny(Of FormatException)(Function() System.Convert.FromBase64String(szResult))
+        ' A key under eight bytes makes DES throw; nothing comes back and the error is kept.
+        Assert.Equal("", b.Encrypt("hello", "abc"))
+        Assert.NotEmpty(b.LastException)
     End Sub
 
     <Fact>
@@ -69,12 +68,15 @@ Public Class BaseTests
         b.ClearExceptions()
         Assert.False(b.CheckVars("", ""))
         Assert.Equal("No Company Code Setup", b.LastException)
+        ' An earlier error does not let missing codes pass.
+        Assert.False(b.CheckVars("C1", ""))
+        Assert.Equal("No Company Code Setup", b.LastException)
     End Sub
 
     <Fact>
     Public Sub DomainFromURL_NeedsSchemeAndPath()
         Dim b As New cSoapApiBase
-        Assert.Equal("", b.DomainFromURL("http://host.example"))
+        Assert.Equal("host.example", b.DomainFromURL("http://host.example"))
         Assert.Equal("", b.DomainFromURL("host.example/a/b"))
         Assert.Equal("", b.DomainFromURL("http://"))
         Assert.Equal("", b.DomainFromURL(Nothing))
