@@ -278,9 +278,8 @@ Namespace SoapApis
 
             ''' <summary>
             ''' The whole response is loaded into memory first so that a copy can be captured before
-            ''' the proxy deserializes it. If loading throws, the document stays empty:
-            ''' GetResponseXml then returns an empty string and the proxy gets a reader over empty
-            ''' text.
+            ''' the proxy deserializes it. If loading throws, GetResponseXml returns an empty
+            ''' string and the load error is passed on to the caller.
             ''' </summary>
             Protected Overrides Function GetReaderForMessage(ByVal message As SoapClientMessage, ByVal bufferSize As Integer) As System.Xml.XmlReader
                 Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
@@ -289,7 +288,8 @@ Namespace SoapApis
                 Try
                     objXmlDoc.Load(objXmlReader)
                 Catch ex As Exception
-
+                    m_sResponse = String.Empty
+                    Throw
                 End Try
 
                 Dim objStringWriter As New StringWriter
@@ -366,7 +366,7 @@ Namespace SoapApis
                     ' The value is sent verbatim after "Basic ", so it must already be the encoded
                     ' credentials. An empty value sends no Authorization header, and a failure
                     ' while adding the header is ignored.
-                    If (m_szAuthHeader.Length > 0) Then
+                    If (Not String.IsNullOrEmpty(m_szAuthHeader)) Then
                         Try
                             CType(oRequest, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                         Catch ex As Exception
