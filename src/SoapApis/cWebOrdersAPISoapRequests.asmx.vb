@@ -338,6 +338,8 @@ Namespace SoapApis
 
                 Catch ex As Exception
 
+                    m_sResponse = String.Empty
+                    Throw
 
                 End Try
 
@@ -421,7 +423,7 @@ Namespace SoapApis
 
                     DirectCast(objRequest, HttpWebRequest).SendChunked = m_bSendChunked
 
-                    If m_szAuthHeader.Length > 0 Then
+                    If Not String.IsNullOrEmpty(m_szAuthHeader) Then
 
                         Try
 
