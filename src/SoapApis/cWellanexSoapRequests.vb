@@ -261,11 +261,12 @@ Namespace SoapApis
 				Dim xmlDoc As New XmlDocument
 				' With no resolver, DTDs or external entities in the response are not fetched.
 				xmlDoc.XmlResolver = Nothing
-				' A load failure is ignored: the document stays empty, the captured response is
-				' empty and the returned reader has no content.
+				' A load failure is passed on to the caller with its original exception.
 				Try
 					xmlDoc.Load(reader)
 				Catch ex As Exception
+					Me.m_sResponse = String.Empty
+					Throw
 				End Try
 
 				' XML-Code abrufen ... als String speichern
@@ -339,7 +340,7 @@ Namespace SoapApis
 					If TypeOf objWebRequest Is HttpWebRequest Then
 						DirectCast(objWebRequest, HttpWebRequest).KeepAlive = Me.m_bKeepAlive
 						DirectCast(objWebRequest, HttpWebRequest).SendChunked = Me.m_bSendChunked
-						If Me.m_szAuthHeader.Length > 0 Then
+						If Not String.IsNullOrEmpty(Me.m_szAuthHeader) Then
 							Try
 								' If the header cannot be added, the exception is ignored and the
 								' request goes out without authentication.
