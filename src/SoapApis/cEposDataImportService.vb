@@ -36,7 +36,7 @@ Namespace SoapApis
 				If TypeOf objWebRequest Is HttpWebRequest Then
 					DirectCast(objWebRequest, HttpWebRequest).KeepAlive = Me.m_bKeepAlive
 					DirectCast(objWebRequest, HttpWebRequest).SendChunked = Me.m_bSendChunked
-					If Me.m_szAuthHeader.Length > 0 Then
+					If Not String.IsNullOrEmpty(Me.m_szAuthHeader) Then
 						Try
 							' Expects an already Base64-encoded "user:password". A failure to add
 							' the header is ignored and the request is sent without it.
