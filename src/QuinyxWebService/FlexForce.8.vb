@@ -202,7 +202,7 @@ Namespace QuinyxWebService
         '''<remarks/>
         <System.Web.Services.Protocols.SoapRpcMethodAttribute("uri:FlexForce/GetUnitsAPIKey", RequestNamespace:="uri:FlexForce", ResponseNamespace:="uri:FlexForce")>  _
         Public Function wsdlGetUnitsAPIKeyV2(ByVal apiKey As String) As <System.Xml.Serialization.SoapElementAttribute("return")> UnitKeyV2()
-            Dim results() As Object = Me.Invoke("wsflJglSrpalWQZEusQ0", New Object() {apiKey})
+            Dim results() As Object = Me.Invoke("wsdlGetUnitsAPIKeyV2", New Object() {apiKey})
             Return CType(results(0),UnitKeyV2())
         End Function
         

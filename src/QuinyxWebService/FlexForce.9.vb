@@ -20,7 +20,7 @@ Namespace QuinyxWebService
             End If
             ' The userState is handed back unchanged in the completed event args. It is the only
             ' way to tell apart several calls that are pending on the same proxy at once.
-            Me.InvokeAsync("wsflJglSrpalWQZEusQ0", New Object() {apiKey}, Me.wsdlGetUnitsAPIKeyV2OperationCompleted, userState)
+            Me.InvokeAsync("wsdlGetUnitsAPIKeyV2", New Object() {apiKey}, Me.wsdlGetUnitsAPIKeyV2OperationCompleted, userState)
         End Sub
         
         ''' <summary>
