@@ -32,6 +32,19 @@ Public Class QuinyxTests
     End Sub
 
     <Fact>
+    Public Sub UpdateSectionsAndUnitKeys_CallTheirOwnOperations()
+        Dim s As New cQuinyxSoapRequests.cQuinyxService
+        Using objHost As New OneReply("<s:Envelope")
+            s.Url = objHost.Url
+            Assert.ThrowsAny(Of Exception)(Function() s.wsdlUpdateSections("K1", New Section() {New Section}))
+            Assert.Equal("""uri:FlexForce/UpdateSections""", objHost.SoapAction)
+        End Using
+        s.Url = StandIn.Url("FlexForce")
+        Assert.NotNull(s.wsdlGetUnitsAPIKeyV2("K1"))
+        Assert.Contains("wsdlGetUnitsAPIKeyV2Response", s.GetResponseXml)
+    End Sub
+
+    <Fact>
     Public Sub Wrapper_AfterDisposeCallsThrow()
         Dim w As New cQuinyxSoapRequests
         w.Url = StandIn.Url("FlexForce")
