@@ -56,7 +56,7 @@ Namespace Rezlynx
             Dim results() As Object = Me.Invoke("cnb_CancelEvent", New Object() {eventRef, cancelReason, cancelNotes})
             ' The return value is always at index 0. If the response holds no result element, this
             ' gives Nothing rather than throwing.
-            Return CType(CType(results(0),CancellationResult),CancellationResult)
+            Return CType(results(0),CancellationResult)
         End Function
         
         ''' <summary>
@@ -96,7 +96,7 @@ Namespace Rezlynx
             ' New Object(-1) {} is an empty array, so an operation with no parameters sends an
             ' empty wrapped request.
             Dim results() As Object = Me.Invoke("cnb_GetAllCancellationReasons", New Object(-1) {})
-            Return CType(CType(results(0),CancellationReasonsWebResponse),CancellationReasonsWebResponse)
+            Return CType(results(0),CancellationReasonsWebResponse)
         End Function
         
         Public Overloads Sub cnb_GetAllCancellationReasonsAsync()
@@ -127,7 +127,7 @@ Namespace Rezlynx
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RLXSOAP19/RLXSOAP19/cnb_SaveFunctionBooking", RequestNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", ResponseNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function cnb_SaveFunctionBooking(ByVal funBooking As CNBFunction) As FunctionBookingWebResponse
             Dim results() As Object = Me.Invoke("cnb_SaveFunctionBooking", New Object() {funBooking})
-            Return CType(CType(results(0),FunctionBookingWebResponse),FunctionBookingWebResponse)
+            Return CType(results(0),FunctionBookingWebResponse)
         End Function
         
         Public Overloads Sub cnb_SaveFunctionBookingAsync(ByVal funBooking As CNBFunction)
@@ -156,7 +156,7 @@ Namespace Rezlynx
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RLXSOAP19/RLXSOAP19/cnb_GetFunRoomLayoutsForFunRoomID", RequestNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", ResponseNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function cnb_GetFunRoomLayoutsForFunRoomID(ByVal roomID As String) As FunctionLayoutsWebResponse
             Dim results() As Object = Me.Invoke("cnb_GetFunRoomLayoutsForFunRoomID", New Object() {roomID})
-            Return CType(CType(results(0),FunctionLayoutsWebResponse),FunctionLayoutsWebResponse)
+            Return CType(results(0),FunctionLayoutsWebResponse)
         End Function
         
         Public Overloads Sub cnb_GetFunRoomLayoutsForFunRoomIDAsync(ByVal roomID As String)
@@ -185,7 +185,7 @@ Namespace Rezlynx
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RLXSOAP19/RLXSOAP19/cnb_GetFunctionBooking", RequestNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", ResponseNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function cnb_GetFunctionBooking(ByVal bookRef As String) As CNBFunction
             Dim results() As Object = Me.Invoke("cnb_GetFunctionBooking", New Object() {bookRef})
-            Return CType(CType(results(0),CNBFunction),CNBFunction)
+            Return CType(results(0),CNBFunction)
         End Function
         
         Public Overloads Sub cnb_GetFunctionBookingAsync(ByVal bookRef As String)
@@ -215,7 +215,7 @@ Namespace Rezlynx
             ' eventRef must come before bookRef to match the signature. Both are strings, so
             ' swapping them would still compile but would send the wrong values.
             Dim results() As Object = Me.Invoke("cnb_CancelFunctionBooking", New Object() {eventRef, bookRef})
-            Return CType(CType(results(0),FunctionBookingCancellationResult),FunctionBookingCancellationResult)
+            Return CType(results(0),FunctionBookingCancellationResult)
         End Function
         
         Public Overloads Sub cnb_CancelFunctionBookingAsync(ByVal eventRef As String, ByVal bookRef As String)
@@ -243,7 +243,7 @@ Namespace Rezlynx
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RLXSOAP19/RLXSOAP19/cnb_SaveDelegate", RequestNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", ResponseNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function cnb_SaveDelegate(ByVal cnbDelegate As CNBDelegate) As DelegateSaveResult
             Dim results() As Object = Me.Invoke("cnb_SaveDelegate", New Object() {cnbDelegate})
-            Return CType(CType(results(0),DelegateSaveResult),DelegateSaveResult)
+            Return CType(results(0),DelegateSaveResult)
         End Function
         
         Public Overloads Sub cnb_SaveDelegateAsync(ByVal cnbDelegate As CNBDelegate)
@@ -272,7 +272,7 @@ Namespace Rezlynx
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RLXSOAP19/RLXSOAP19/cnb_GetDelegate", RequestNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", ResponseNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function cnb_GetDelegate(ByVal cnbDelegate As CNBDelegate) As CNBDelegate
             Dim results() As Object = Me.Invoke("cnb_GetDelegate", New Object() {cnbDelegate})
-            Return CType(CType(results(0),CNBDelegate),CNBDelegate)
+            Return CType(results(0),CNBDelegate)
         End Function
         
         Public Overloads Sub cnb_GetDelegateAsync(ByVal cnbDelegate As CNBDelegate)
@@ -301,7 +301,7 @@ Namespace Rezlynx
          System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/RLXSOAP19/RLXSOAP19/cnb_CancelDelegate", RequestNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", ResponseNamespace:="http://tempuri.org/RLXSOAP19/RLXSOAP19", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
         Public Function cnb_CancelDelegate(ByVal cnbDelegate As CNBDelegate) As DelegateCancellationResult
             Dim results() As Object = Me.Invoke("cnb_CancelDelegate", New Object() {cnbDelegate})
-            Return CType(CType(results(0),DelegateCancellationResult),DelegateCancellationResult)
+            Return CType(results(0),DelegateCancellationResult)
         End Function
         
         Public Overloads Sub cnb_CancelDelegateAsync(ByVal cnbDelegate As CNBDelegate)
