@@ -1,6 +1,6 @@
 Imports SoapApis.SoapApis
 
-' J29: the shared base every wrapper's caller uses (cSoapApiBase).
+' The shared base every wrapper's caller uses (cSoapApiBase).
 Public Class BaseTests
 
     Public Class cRec
@@ -14,7 +14,7 @@ Public Class BaseTests
     End Class
 
     <Fact>
-    Public Sub J29_BaseHelpers()
+    Public Sub BaseHelpers()
         Dim b As New cSoapApiBase
         ' DES with the key's first eight characters and the fixed IV, in Base64.
         Dim szEnc As String = b.Encrypt("hello", "12345678abc")

@@ -1,6 +1,6 @@
 Imports SoapApis.SoapApis
 
-' J4 EPOS data import: cEposDataImportService over the EPOSDataImport proxy.
+' EPOS data import: cEposDataImportService over the EPOSDataImport proxy.
 Public Class EposDataImportTests
 
     ' Keeps what each request carried when it went out, and opens request building to the test.
@@ -18,7 +18,7 @@ Public Class EposDataImportTests
     End Class
 
     <Fact>
-    Public Sub J4_ImportCallsWithAuthAndKeepAlive()
+    Public Sub ImportCallsWithAuthAndKeepAlive()
         Dim s As New cService
         s.Url = StandIn.Url("EposDataImport/eposdataimport.asmx")
         s.AuthHeader = New cSoapApiBase With {.UserName = "user", .Password = "pass"}.MakeAuthHeader()

@@ -1,11 +1,11 @@
 Imports SoapApis.SoapApis
 Imports SoapApis.EposTabService
 
-' J5 tabs: new tabs, link and unlink, tab stored, requests (cEposTabSoapRequests over the EposTabService proxy).
+' Tabs: new tabs, link and unlink, tab stored, requests (cEposTabSoapRequests over the EposTabService proxy).
 Public Class EposTabTests
 
     <Fact>
-    Public Sub J5_NewTabsLinkUnlinkStoredRequests()
+    Public Sub NewTabsLinkUnlinkStoredRequests()
         Dim w As New cEposTabSoapRequests
         w.Url = StandIn.Url("EposTabService.asmx")
 
@@ -34,7 +34,7 @@ Public Class EposTabTests
     End Sub
 
     <Fact>
-    Public Sub J5_DisposedWrapperReturnsDefaultsAndCallsThrow()
+    Public Sub DisposedWrapperReturnsDefaultsAndCallsThrow()
         Dim w As New cEposTabSoapRequests
         w.Url = StandIn.Url("EposTabService.asmx")
         w.Dispose()

@@ -1,7 +1,7 @@
 Imports SoapApis.SoapApis
 Imports SoapApis.EposFileImportService
 
-' J7: file import, updates, templates, sessions and heartbeat (cFileImportSoapRequests).
+' File import, updates, templates, sessions and heartbeat (cFileImportSoapRequests).
 Public Class FileImportTests
 
     ' Opens the inner service's request building to the test.
@@ -19,7 +19,7 @@ Public Class FileImportTests
     End Function
 
     <Fact>
-    Public Sub J7_SessionFilesTemplatesHeartbeat()
+    Public Sub SessionFilesTemplatesHeartbeat()
         Dim w As cFileImportSoapRequests = NewWrapper()
         Dim objTest As cServiceTestResult = w.ServiceTest("C1", "L1", 3, "web", "pw")
         Assert.Equal(eNumErrorStatus.NoError, objTest.m_eCompanyError)

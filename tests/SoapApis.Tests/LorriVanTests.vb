@@ -1,11 +1,11 @@
 Imports SoapApis.SoapApis
 Imports SoapApis.LorriVanWebService
 
-' J10 HTNG charge posting, reservations, ping and config info (cLorriVanSoapRequests over HTNG_Interface).
+' HTNG charge posting, reservations, ping and config info (cLorriVanSoapRequests over HTNG_Interface).
 Public Class LorriVanTests
 
     <Fact>
-    Public Sub J10_PostChargeReservationsPingConfig()
+    Public Sub PostChargeReservationsPingConfig()
         Dim w As New cLorriVanSoapRequests
         w.Url = StandIn.Url("htng/HTNG_Interface.svc")
 

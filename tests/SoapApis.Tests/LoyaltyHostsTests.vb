@@ -2,7 +2,7 @@ Imports SoapApis.SoapApis
 Imports Cyl = SoapApis.CylanixWebService2
 Imports Wel = SoapApis.WellanexWebServices
 
-' J1, J2, J3, J6, J9, J25, J27: loyalty hosts and room posting.
+' Loyalty hosts and room posting.
 Public Class LoyaltyHostsTests
 
     Private Shared Function Terminal() As Cyl.SignedTerminalIdentity
@@ -10,7 +10,7 @@ Public Class LoyaltyHostsTests
     End Function
 
     <Fact>
-    Public Sub J1_CylanixRewardsPointsEMoneyBalance()
+    Public Sub CylanixRewardsPointsEMoneyBalance()
         Dim w As New cCylanixSoapRequests
         w.Url = StandIn.Url("CylanixHostAPI.svc")
         Dim objIdentity As New Cyl.Identity
@@ -27,14 +27,14 @@ Public Class LoyaltyHostsTests
     End Sub
 
     <Fact>
-    Public Sub J2_LiveStorePushEvents()
+    Public Sub LiveStorePushEvents()
         Dim w As New cLiveStoreSoapRequests
         w.Url = StandIn.Url("Service2.asmx")
         Assert.Equal("<events><e id=""1""/></events>", w.PushEvents("<events><e id=""1""/></events>"))
     End Sub
 
     <Fact>
-    Public Sub J3_TelvolioRoomInfoPostSettlement()
+    Public Sub TelvolioRoomInfoPostSettlement()
         Dim w As New cTelvoLioSoapRequests
         w.Url = StandIn.Url("pms_ws.asmx")
         Dim objInfo As cTelvoLioSoapRequests.RoomInfo = w.GetRoomInfo(101, 1)
@@ -46,7 +46,7 @@ Public Class LoyaltyHostsTests
     End Sub
 
     <Fact>
-    Public Sub J6_FennezaRedeemVoucher()
+    Public Sub FennezaRedeemVoucher()
         Dim w As New cFENNEZAVouchersSoapRequests
         w.Url = StandIn.Url("soap")
         Dim objResult = w.RedeemVoucher("KEY", "VCODE-1", 1)
@@ -56,7 +56,7 @@ Public Class LoyaltyHostsTests
     End Sub
 
     <Fact>
-    Public Sub J9_KxRoomChargeAndOccupant()
+    Public Sub KxRoomChargeAndOccupant()
         Dim w As New cKXEposSoapRequests
         w.Url = StandIn.Url("KxEPOS.asmx")
         Assert.NotNull(w.CheckRoomOccupant("101", 1, 2))
@@ -65,7 +65,7 @@ Public Class LoyaltyHostsTests
     End Sub
 
     <Fact>
-    Public Sub J25_SydeDexMemberSaleReward()
+    Public Sub SydeDexMemberSaleReward()
         Dim w As New cSydeDexSoapRequests
         w.Url = StandIn.Url("StandardLoyaltyWS.asmx")
         Assert.NotNull(w.GetMemberV1("TOK", "TR1", "S1", "CARD1", "1", "2", "2026-12-15T10:00:00"))
@@ -77,7 +77,7 @@ Public Class LoyaltyHostsTests
     End Sub
 
     <Fact>
-    Public Sub J27_WellanexAuthenticateVerifyCharge()
+    Public Sub WellanexAuthenticateVerifyCharge()
         Dim w As New cWellanexSoapRequests
         w.Url = StandIn.Url("EPOSService.svc")
         Assert.NotNull(w.Authenticate(New Wel.AuthenticateRequest))

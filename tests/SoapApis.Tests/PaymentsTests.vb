@@ -4,11 +4,11 @@ Imports Paydiant = SoapApis.PaydiantWebService
 Imports Sage = SoapApis.SagePayAPI
 Imports PassBook = SoapApis.PassBookWebService
 
-' J8 gift cards, J11 card credit, J12 passbook voucher, J13 checkout token/update/cancel, J24 cloud payments.
+' Gift cards, card credit, passbook voucher, checkout token/update/cancel, cloud payments.
 Public Class PaymentsTests
 
     <Fact>
-    Public Sub J8_GiftCards()
+    Public Sub GiftCards()
         Dim w As New cGiftCardSoapRequests With {.Url = StandIn.Url("GiftCardWebService.asmx")}
         Assert.IsType(Of cPartnerCheckBalanceResult)(w.PartnerCheckBalance("K1", "L1", 2, eNumPartnerType.None, "6001", "1234", 7))
         Assert.Contains("<szCardNo>6001</szCardNo><szCardPin>1234</szCardPin><lClerkID>7</lClerkID>", w.GetRequestXml)
@@ -21,7 +21,7 @@ Public Class PaymentsTests
     End Sub
 
     <Fact>
-    Public Sub J11_CreditTransaction()
+    Public Sub CreditTransaction()
         Dim w As New cMercuryPaymentsSoapRequests With {.Url = StandIn.Url("ws.asmx")}
         Dim szTran As String = "<TStream><Transaction><Invoice>1</Invoice><Amount>12.50</Amount></Transaction></TStream>"
         Assert.Equal(szTran, w.CreditTransaction(szTran, "pw1"))
@@ -29,7 +29,7 @@ Public Class PaymentsTests
     End Sub
 
     <Fact>
-    Public Sub J12_PassbookVoucher()
+    Public Sub PassbookVoucher()
         Dim w As New cPassBookSoapRequests With {.Url = StandIn.Url("purchase.asmx")}
         Assert.IsType(Of PassBook.cVoucherResult)(w.Voucher("V1", 10.5, True, "S1", 3, 7))
         ' The proxy's voucher1 parameter travels as the element "voucher".
@@ -38,7 +38,7 @@ Public Class PaymentsTests
     End Sub
 
     <Fact>
-    Public Sub J13_CheckoutTokenUpdateCancel()
+    Public Sub CheckoutTokenUpdateCancel()
         Dim w As New cPaydiantSoapRequests With {.Url = StandIn.Url("PosGatewayService")}
         Assert.IsType(Of Paydiant.obtainCheckoutTokenResponse)(w.obtainCheckoutToken(New Paydiant.obtainCheckoutTokenRequest With {.merchantId = "M1", .terminalId = "T1"}))
         Assert.Contains("<obtainCheckoutTokenRequest merchantId=""M1"" terminalId=""T1""", w.GetRequestXml)
@@ -50,7 +50,7 @@ Public Class PaymentsTests
     End Sub
 
     <Fact>
-    Public Sub J24_CloudPayments()
+    Public Sub CloudPayments()
         Dim w As New cSagePayAPISoapRequests With {.Url = StandIn.Url("Payment.asmx")}
         Assert.IsType(Of cSagePayAPISoapRequests.PaymentResponse)(w.AddPayment("M1", "C1", "P1", "2026-12-15", "10:30", "CARD", "SALE", "GBP", "12.50", "POS1", "OP1", "D1", "DEV1", "RC"))
         Assert.Contains("<transactionValue>12.50</transactionValue><posReference>POS1</posReference>", w.GetRequestXml)
@@ -68,7 +68,7 @@ Public Class PaymentsTests
 
     ' The wrapper hands back its own classes, filled by CopyClass from the proxy's: every field must carry over.
     <Fact>
-    Public Sub J24_CopyClassFillsEveryField()
+    Public Sub CopyClassFillsEveryField()
         CheckCopy(Of cSagePayAPISoapRequests.PaymentResponse)(New Sage.PaymentResponse)
         CheckCopy(Of cSagePayAPISoapRequests.CheckPaymentStatusResponse)(New Sage.CheckPaymentStatusResponse)
         CheckCopy(Of cSagePayAPISoapRequests.BulkCloudPaymentsResponse)(New Sage.BulkCloudPaymentsResponse)

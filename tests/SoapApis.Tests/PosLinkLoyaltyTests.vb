@@ -1,11 +1,11 @@
 Imports SoapApis.SoapApis
 Imports SoapApis.PosLinkLoyaltyWebService
 
-' J17 loyalty cards, stamps, points, cash top-ups and employee search (cPosLinkLoyaltySoapRequests).
+' Loyalty cards, stamps, points, cash top-ups and employee search (cPosLinkLoyaltySoapRequests).
 Public Class PosLinkLoyaltyTests
 
     <Fact>
-    Public Sub J17_CardsStampsPointsCashEmployees()
+    Public Sub CardsStampsPointsCashEmployees()
         Dim w As New cPosLinkLoyaltySoapRequests
         w.Url = StandIn.Url("LoyaltyWebService/PosLinkLoyaltyService.asmx")
 

@@ -6,11 +6,11 @@ Imports PL = SoapApis.PosLinkPlayLinkWebService
 Imports RM = SoapApis.PosLinkRoomWebService
 Imports TR = SoapApis.PosLinkTableResWebService
 
-' J14, J15, J16, J18, J19, J20: the PosLink services through their wrappers, against the stand-in.
+' The PosLink services through their wrappers, against the stand-in.
 Public Class PosLinkServicesTests
 
     <Fact>
-    Public Sub J14_CashlessFunds()
+    Public Sub CashlessFunds()
         Dim w As New cPosLinkCashLessSoapRequests
         w.Url = StandIn.Url("PosLinkCashLessService.asmx")
         Dim r As CL.cCreditDebitFundResult = w.CreditDebitFund("TOK", "G-1", 1, 2, 15, 12, 2026, 10, 30, 77, 0, CL.enumTransType.None, CL.enumTransSource.None, 0, 12.5, 4, "")
@@ -27,7 +27,7 @@ Public Class PosLinkServicesTests
     End Sub
 
     <Fact>
-    Public Sub J15_ConnectInitStatusLongPoll()
+    Public Sub ConnectInitStatusLongPoll()
         Dim w As New cPosLinkConnectSoapRequests
         w.Url = StandIn.Url("PosLinkService.asmx")
         Assert.False(w.Init("C1", "", "L1", 3).m_bError)
@@ -43,7 +43,7 @@ Public Class PosLinkServicesTests
     End Sub
 
     <Fact>
-    Public Sub J16_LedgerDeposits()
+    Public Sub LedgerDeposits()
         Dim w As New cPosLinkLedgerSoapRequests
         w.Url = StandIn.Url("PosLinkLedgerDepositService.asmx")
         Dim objRec As New LD.cLedgerDepositListRec With {.m_lCustomerNo = 77, .m_lRef = 501, .m_szDescription = "Wedding deposit"}
@@ -59,7 +59,7 @@ Public Class PosLinkServicesTests
     End Sub
 
     <Fact>
-    Public Sub J18_PlayBookingsCheckIn()
+    Public Sub PlayBookingsCheckIn()
         Dim w As New cPosLinkPlayLinkSoapRequests
         w.Url = StandIn.Url("PosLinkPlayLinkService.asmx")
         Assert.Equal(PL.eNumErrorStatus.NoError, w.GetPlayLinkBookings("K1", 2, 15, 12, 2026, PL.eBookingStatus.None).m_eErrorCode)
@@ -73,7 +73,7 @@ Public Class PosLinkServicesTests
     End Sub
 
     <Fact>
-    Public Sub J19_RoomChargesSettlement()
+    Public Sub RoomChargesSettlement()
         Dim w As New cPosLinkRoomSoapRequests
         w.Url = StandIn.Url("PosLinkRoomService.asmx")
         Assert.Equal(RM.eNumRoomChargeStatus.None, w.AddRoomCharge("K1", 1, 204, 9001, 1, 55, 2, "Dinner", 42.5D, 7, 15, 12, 2026, 20, 15, 0, 1).m_eErrorCode)
@@ -88,7 +88,7 @@ Public Class PosLinkServicesTests
     End Sub
 
     <Fact>
-    Public Sub J20_TableReservations()
+    Public Sub TableReservations()
         Dim w As New cPosLinkTableResSoapRequests
         w.Url = StandIn.Url("PosLinkTableResService.asmx")
         Assert.Equal(0, w.GetLiveResBookings("K1", 15, 12, 2026).m_iBookings)

@@ -1,10 +1,10 @@
 Imports SoapApis.SoapApis
 
-' J30: web proxy settings (cProxy).
+' Web proxy settings (cProxy).
 Public Class ProxyTests
 
     <Fact>
-    Public Sub J30_GetProxyAndInitProxy()
+    Public Sub GetProxyAndInitProxy()
         Dim r As cProxy.cGetProxyResult = cProxy.GetProxy(True, False, False, True, "http://proxy.local", 8080, "u", "p", "dom")
         Assert.True(r.m_bOK)
         Assert.Equal(New Uri("http://proxy.local:8080/"), r.m_objProxy.Address)

@@ -1,11 +1,11 @@
 Imports SoapApis.SoapApis
 Imports SoapApis.QuinyxWebService
 
-' J22 time punches, on the FlexForce wrapper (rpc/encoded SOAP).
+' Time punches, on the FlexForce wrapper (rpc/encoded SOAP).
 Public Class QuinyxTests
 
     <Fact>
-    Public Sub J22_PunchAndReadTimePunches()
+    Public Sub PunchAndReadTimePunches()
         Dim w As New cQuinyxSoapRequests
         w.Url = StandIn.Url("FlexForce")
         For Each szBadge As String In New String() {"B100", "B200"}

@@ -1,6 +1,6 @@
 Imports SoapApis.SoapApis
 
-' J23 hotel PMS on the Rezlynx wrapper: log in, post to a room, Z reads, analysis and pay type lists.
+' Hotel PMS on the Rezlynx wrapper: log in, post to a room, Z reads, analysis and pay type lists.
 Public Class RezlynxTests
 
     Private Function Wrapper() As cRezlynxSoapRequests
@@ -10,7 +10,7 @@ Public Class RezlynxTests
     End Function
 
     <Fact>
-    Public Sub J23_LogInPostZReadLists()
+    Public Sub LogInPostZReadLists()
         Dim w As cRezlynxSoapRequests = Wrapper()
         ' XML reads CR LF back as LF, so a changed string shows the session ID was replaced by the reply's.
         Dim szSession As String = "S1" & vbCrLf & "A"

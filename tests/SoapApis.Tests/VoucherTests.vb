@@ -1,6 +1,6 @@
 Imports SoapApis.SoapApis
 
-' J21 vouchers and J28 connection settings and XML capture, on the voucher wrapper.
+' Vouchers, and connection settings and XML capture, on the voucher wrapper.
 Public Class VoucherTests
 
     ' Opens the inner service's request building to the test.
@@ -12,7 +12,7 @@ Public Class VoucherTests
     End Class
 
     <Fact>
-    Public Sub J21_IssueUseReversePoll()
+    Public Sub IssueUseReversePoll()
         Dim w As New cPosLinkVoucherSoapRequests
         w.Url = StandIn.Url("PosLinkVoucherWebService.asmx")
         Assert.NotNull(w.OnIssueVoucher("K1", 1001, 55, 15, 12, 2026, 10, 30, 1))
@@ -27,7 +27,7 @@ Public Class VoucherTests
     End Sub
 
     <Fact>
-    Public Sub J28_ConnectionSettingsAndCapture()
+    Public Sub ConnectionSettingsAndCapture()
         Dim s As New cService
         s.Url = StandIn.Url("PosLinkVoucherWebService.asmx")
         Dim b As New cSoapApiBase With {.UserName = "user", .Password = "pass"}

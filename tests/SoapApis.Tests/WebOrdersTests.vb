@@ -1,11 +1,11 @@
 Imports SoapApis.SoapApis
 Imports SoapApis.WebOrdersAPI
 
-' J26 web orders: poll, order and at-store status, stock levels, payments (cWebOrdersAPISoapRequests).
+' Web orders: poll, order and at-store status, stock levels, payments (cWebOrdersAPISoapRequests).
 Public Class WebOrdersTests
 
     <Fact>
-    Public Sub J26_PollStatusStockPayments()
+    Public Sub PollStatusStockPayments()
         Dim w As New cWebOrdersAPISoapRequests
         w.Url = StandIn.Url("WebOrdersAPI.asmx")
 
@@ -41,7 +41,7 @@ Public Class WebOrdersTests
     End Sub
 
     <Fact>
-    Public Sub J26_DisposedWrapperReturnsDefaultsAndCallsThrow()
+    Public Sub DisposedWrapperReturnsDefaultsAndCallsThrow()
         Dim w As New cWebOrdersAPISoapRequests
         w.Url = StandIn.Url("WebOrdersAPI.asmx")
         w.Dispose()
