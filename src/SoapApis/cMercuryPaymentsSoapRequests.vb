@@ -288,13 +288,13 @@ Namespace SoapApis
                     ' characters are removed, leaving "<a><b>". Prefixes other than "s", or a
                     ' header with attributes, are not matched.
                     Dim szRemove As String = "</s:Header>"
-                    Dim szStart As Integer = szXml.IndexOf("<s:Header>")
-                    Dim szEnd As Integer = szXml.IndexOf(szRemove)
-                    Dim szTotal As Integer = szEnd - szStart
+                    Dim iStart As Integer = szXml.IndexOf("<s:Header>")
+                    Dim iEnd As Integer = szXml.IndexOf(szRemove)
+                    Dim iTotal As Integer = iEnd - iStart
 
-                    If (szStart > -1 AndAlso szEnd > -1) Then
-                        szTotal = szTotal + szRemove.Length
-                        szXml = szXml.Remove(szStart, szTotal)
+                    If (iStart > -1 AndAlso iEnd > -1) Then
+                        iTotal = iTotal + szRemove.Length
+                        szXml = szXml.Remove(iStart, iTotal)
                     End If
 
                 End If

@@ -313,13 +313,13 @@ Namespace SoapApis
                     ' the literal "s" prefix with no attributes matches; any other header form
                     ' passes through unchanged.
                     Dim szRemove As String = "</s:Header>"
-                    Dim szStart As Integer = szXml.IndexOf("<s:Header>")
-                    Dim szEnd As Integer = szXml.IndexOf(szRemove)
-                    Dim szTotal As Integer = szEnd - szStart
+                    Dim iStart As Integer = szXml.IndexOf("<s:Header>")
+                    Dim iEnd As Integer = szXml.IndexOf(szRemove)
+                    Dim iTotal As Integer = iEnd - iStart
 
-                    If (szStart > -1 AndAlso szEnd > -1) Then
-                        szTotal = szTotal + szRemove.Length
-                        szXml = szXml.Remove(szStart, szTotal)
+                    If (iStart > -1 AndAlso iEnd > -1) Then
+                        iTotal = iTotal + szRemove.Length
+                        szXml = szXml.Remove(iStart, iTotal)
                     End If
 
                 End If
