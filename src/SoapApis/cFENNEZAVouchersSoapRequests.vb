@@ -283,12 +283,12 @@ Public Class cFENNEZAVouchersSoapRequests
 				' keeps its header. Example: "<s:Header>" at 40 and "</s:Header>" at 120 give a
 				' length of 80 + 11 = 91. That removes positions 40 through 130, the whole element
 				' including its closing tag.
-				Dim objIndexStart As Integer = szXmlInnerXml.IndexOf("<s:Header>")
-				Dim objIndexEnd As Integer = szXmlInnerXml.IndexOf(szSearch)
-				Dim objIndexLength As Integer = objIndexEnd - objIndexStart
-				If objIndexStart > -1 AndAlso objIndexEnd > -1 Then
-					objIndexLength = objIndexLength + szSearch.Length
-					szXmlInnerXml = szXmlInnerXml.Remove(objIndexStart, objIndexLength)
+				Dim iIndexStart As Integer = szXmlInnerXml.IndexOf("<s:Header>")
+				Dim iIndexEnd As Integer = szXmlInnerXml.IndexOf(szSearch)
+				Dim iIndexLength As Integer = iIndexEnd - iIndexStart
+				If iIndexStart > -1 AndAlso iIndexEnd > -1 Then
+					iIndexLength = iIndexLength + szSearch.Length
+					szXmlInnerXml = szXmlInnerXml.Remove(iIndexStart, iIndexLength)
 				End If
 			End If
 			' The proxy deserializes from this string and not from the network stream, so it reads

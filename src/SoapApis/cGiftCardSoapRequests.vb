@@ -311,12 +311,12 @@ Public Class cGiftCardSoapRequests
 				' Only the literal "s:" prefix is matched, and only its first occurrence is
 				' removed. Example: start 50 and end 200 give 150 + 11 = 161 characters, which
 				' covers the opening tag through the end of "</s:Header>".
-				Dim objIndexStart As Integer = szXmlInnerXml.IndexOf("<s:Header>")
-				Dim objIndexEnd As Integer = szXmlInnerXml.IndexOf(szSearch)
-				Dim objIndexLength As Integer = objIndexEnd - objIndexStart
-				If objIndexStart > -1 AndAlso objIndexEnd > -1 Then
-					objIndexLength = objIndexLength + szSearch.Length
-					szXmlInnerXml = szXmlInnerXml.Remove(objIndexStart, objIndexLength)
+				Dim iIndexStart As Integer = szXmlInnerXml.IndexOf("<s:Header>")
+				Dim iIndexEnd As Integer = szXmlInnerXml.IndexOf(szSearch)
+				Dim iIndexLength As Integer = iIndexEnd - iIndexStart
+				If iIndexStart > -1 AndAlso iIndexEnd > -1 Then
+					iIndexLength = iIndexLength + szSearch.Length
+					szXmlInnerXml = szXmlInnerXml.Remove(iIndexStart, iIndexLength)
 				End If
 			End If
 			' The proxy deserializes from this rebuilt string, so it never sees the response
