@@ -279,11 +279,11 @@ Public Class cPosLinkPlayLinkSoapRequests
                 Dim sHeadEnd As String = "</s:Header>"
                 Dim iStartHeadPos As Int32 = sXml.IndexOf("<s:Header>")
                 Dim iEndHeadPos As Int32 = sXml.IndexOf(sHeadEnd)
-                Dim lngLength As Int32 = iEndHeadPos - iStartHeadPos
+                Dim iLength As Int32 = iEndHeadPos - iStartHeadPos
 
                 If iStartHeadPos > -1 AndAlso iEndHeadPos > -1 Then
-                    lngLength += sHeadEnd.Length
-                    sXml = sXml.Remove(iStartHeadPos, lngLength)
+                    iLength += sHeadEnd.Length
+                    sXml = sXml.Remove(iStartHeadPos, iLength)
 
                 End If
             End If

@@ -299,11 +299,11 @@ Public Class cPosLinkRoomSoapRequests
                 Dim iEndHeadPos As Int32 = sXml.IndexOf(sHeadEnd)
                 ' Worked example: with "<s:Header>" at 20 and "</s:Header>" at 50, the length
                 ' becomes 30 + 11 = 41, removing characters 20 to 60 inclusive.
-                Dim lngLength As Int32 = iEndHeadPos - iStartHeadPos
+                Dim iLength As Int32 = iEndHeadPos - iStartHeadPos
 
                 If iStartHeadPos > -1 AndAlso iEndHeadPos > -1 Then
-                    lngLength += sHeadEnd.Length
-                    sXml = sXml.Remove(iStartHeadPos, lngLength)
+                    iLength += sHeadEnd.Length
+                    sXml = sXml.Remove(iStartHeadPos, iLength)
 
                 End If
             End If
