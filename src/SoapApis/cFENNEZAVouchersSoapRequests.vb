@@ -245,9 +245,9 @@ Public Class cFENNEZAVouchersSoapRequests
 			
 			Me.m_objXmlWriter = New XmlWriterSpy(MyBase.GetWriterForMessage(message, bufferSize))
 			
-			Dim objHeader As String
-			For Each objHeader In Me.m_arrHeaders
-				Me.m_objXmlWriter.AddHeader(objHeader)
+			Dim szHeader As String
+			For Each szHeader In Me.m_arrHeaders
+				Me.m_objXmlWriter.AddHeader(szHeader)
 			Next
 			
 			Return Me.m_objXmlWriter

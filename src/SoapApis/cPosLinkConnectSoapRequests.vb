@@ -258,9 +258,9 @@ Public Class cPosLinkConnectSoapRequests
             ' One spy per message, so only the latest request is kept.
             m_objXmlWriter = New XmlWriterSpy(MyBase.GetWriterForMessage(message, bufferSize))
 
-            For Each objHeader As String In m_arrHeaders
+            For Each szHeader As String In m_arrHeaders
 
-                m_objXmlWriter.AddHeader(objHeader)
+                m_objXmlWriter.AddHeader(szHeader)
 
             Next
 

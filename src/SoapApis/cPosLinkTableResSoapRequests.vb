@@ -226,8 +226,8 @@ Namespace SoapApis
                 ' request.
                 m_objXmlWriter = New XmlWriterSpy(MyBase.GetWriterForMessage(message, bufferSize))
 
-                For Each i As String In m_arrHeaders
-                    m_objXmlWriter.AddHeader(i)
+                For Each szHeader As String In m_arrHeaders
+                    m_objXmlWriter.AddHeader(szHeader)
                 Next
 
                 Return m_objXmlWriter

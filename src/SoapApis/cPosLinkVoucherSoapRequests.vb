@@ -256,8 +256,8 @@ Namespace SoapApis
                 ' A fresh writer per message means GetRequestXml shows only the last request sent.
                 m_objXmlWriter = New XmlWriterSpy(MyBase.GetWriterForMessage(message, bufferSize))
 
-                For Each i As String In m_arrHeaders
-                    m_objXmlWriter.AddHeader(i)
+                For Each szHeader As String In m_arrHeaders
+                    m_objXmlWriter.AddHeader(szHeader)
                 Next
 
                 Return m_objXmlWriter
