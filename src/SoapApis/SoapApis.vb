@@ -440,28 +440,28 @@ Public Class cCylanixSoapRequests
 
         Protected Overrides Function GetWebRequest(ByVal uri As System.Uri) As System.Net.WebRequest
 
-            Dim m_objHttp As System.Net.WebRequest = MyBase.GetWebRequest(uri)
+            Dim objHttp As System.Net.WebRequest = MyBase.GetWebRequest(uri)
 
             ' Matches the exact type only, so a subclass of HttpWebRequest gets none of the
             ' keep-alive, chunking, auth or limit settings.
-            If m_objHttp.[GetType]() Is GetType(HttpWebRequest) Then
+            If objHttp.[GetType]() Is GetType(HttpWebRequest) Then
 
-                CType(m_objHttp, HttpWebRequest).KeepAlive = m_bKeepAlive
-                CType(m_objHttp, HttpWebRequest).SendChunked = m_bSendChunked
+                CType(objHttp, HttpWebRequest).KeepAlive = m_bKeepAlive
+                CType(objHttp, HttpWebRequest).SendChunked = m_bSendChunked
 
                 If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         ' AuthHeader must already hold the encoded Basic credentials, because
                         ' nothing encodes it here. If adding the header fails, the request goes
                         ' out with no Authorization header and no error.
-                        CType(m_objHttp, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
+                        CType(objHttp, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                     Catch ex As Exception
                     End Try
                 End If
 
                 ' Kept so that KillConnections can reach the pool of the most recent request.
                 ' Until a request has been made it stays Nothing.
-                m_objSerivePoint = CType(m_objHttp, HttpWebRequest).ServicePoint
+                m_objSerivePoint = CType(objHttp, HttpWebRequest).ServicePoint
                 ' The ServicePoint is shared by every request from this process to the same host
                 ' and scheme, so the limit set here also applies to other clients of that host. A
                 ' limit of zero or less leaves the ServicePoint's own limit untouched.
@@ -479,7 +479,7 @@ Public Class cCylanixSoapRequests
 
             End If
 
-            Return (m_objHttp)
+            Return (objHttp)
 
         End Function
 
@@ -920,23 +920,23 @@ Public Class cLiveStoreSoapRequests
 
         Protected Overrides Function GetWebRequest(ByVal uri As System.Uri) As System.Net.WebRequest
 
-            Dim m_objHttp As System.Net.WebRequest = MyBase.GetWebRequest(uri)
+            Dim objHttp As System.Net.WebRequest = MyBase.GetWebRequest(uri)
 
-            If m_objHttp.[GetType]() Is GetType(HttpWebRequest) Then
+            If objHttp.[GetType]() Is GetType(HttpWebRequest) Then
 
-                CType(m_objHttp, HttpWebRequest).KeepAlive = m_bKeepAlive
-                CType(m_objHttp, HttpWebRequest).SendChunked = m_bSendChunked
+                CType(objHttp, HttpWebRequest).KeepAlive = m_bKeepAlive
+                CType(objHttp, HttpWebRequest).SendChunked = m_bSendChunked
 
                 If Not String.IsNullOrEmpty(m_szAuthHeader) Then
                     Try
                         ' AuthHeader must already be encoded; a failed add sends the request
                         ' without credentials.
-                        CType(m_objHttp, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
+                        CType(objHttp, HttpWebRequest).Headers.Add("Authorization", "Basic " & m_szAuthHeader)
                     Catch ex As Exception
                     End Try
                 End If
 
-                m_objSerivePoint = CType(m_objHttp, HttpWebRequest).ServicePoint
+                m_objSerivePoint = CType(objHttp, HttpWebRequest).ServicePoint
                 ' Same shared-ServicePoint limit as in cCylanixService; zero or less leaves it
                 ' unchanged.
                 If (ConnectionLimit > 0 AndAlso m_objSerivePoint IsNot Nothing) Then
@@ -953,7 +953,7 @@ Public Class cLiveStoreSoapRequests
 
             End If
 
-            Return (m_objHttp)
+            Return (objHttp)
 
         End Function
 

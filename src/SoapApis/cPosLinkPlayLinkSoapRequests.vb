@@ -252,10 +252,10 @@ Public Class cPosLinkPlayLinkSoapRequests
         ''' A load failure is passed on to the caller, so no empty reader is returned in its place.
         ''' </summary>
         Protected Overrides Function GetReaderForMessage(message As SoapClientMessage, bufferSize As Integer) As XmlReader
-            Dim m_xmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
+            Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
             Dim doc As New XmlDocument
             Try
-                doc.Load(m_xmlReader)
+                doc.Load(objXmlReader)
             Catch ex As Exception
                 m_sResponse = String.Empty
                 Throw

@@ -268,10 +268,10 @@ Public Class cPosLinkRoomSoapRequests
         ''' back without its SOAP header. If loading throws, the error is passed on to the caller.
         ''' </summary>
         Protected Overrides Function GetReaderForMessage(message As SoapClientMessage, bufferSize As Integer) As XmlReader
-            Dim m_xmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
+            Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
             Dim doc As New XmlDocument
             Try
-                doc.Load(m_xmlReader)
+                doc.Load(objXmlReader)
             Catch ex As Exception
                 m_sResponse = String.Empty
                 Throw
