@@ -116,14 +116,14 @@ Namespace SoapApis
                         ' the end tag at 100, 60 + 11 = 71 characters are removed. Only the
                         ' literal "s" prefix with no attributes matches. Any other spelling leaves
                         ' the header in place.
-                        Dim s As String = "</s:Header>"
+                        Dim sHeaderEndTag As String = "</s:Header>"
                         Dim nStartHeader As Int32 = sResponse.IndexOf("<s:Header>")
-                        Dim nEndHeader As Int32 = sResponse.IndexOf(s)
+                        Dim nEndHeader As Int32 = sResponse.IndexOf(sHeaderEndTag)
                         Dim nHeaderlenght As Int32 = nEndHeader - nStartHeader
                         ' Both tags must be found. If either is missing the text is passed on
                         ' unchanged.
                         If nStartHeader > -1 AndAlso nEndHeader > -1 Then
-                            nHeaderlenght = nHeaderlenght + s.Length()
+                            nHeaderlenght = nHeaderlenght + sHeaderEndTag.Length()
                             sResponse = sResponse.Remove(nStartHeader, nHeaderlenght)
                         End If
                     End If
