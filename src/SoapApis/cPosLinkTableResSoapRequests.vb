@@ -268,15 +268,15 @@ Namespace SoapApis
                     ' With the open tag at 40 and the close at 100, it removes 100 - 40 + 11 = 71
                     ' characters. Only the exact prefix "s" on a start tag without attributes
                     ' matches; anything else passes through unchanged.
-                    Dim sFirstTag As String = "</s:Header>"
-                    Dim iTokenPos As Integer = strXML.IndexOf("<s:Header>")
-                    Dim iFirstTagPos As Integer = strXML.IndexOf(sFirstTag)
+                    Dim sEndTag As String = "</s:Header>"
+                    Dim iStartPos As Integer = strXML.IndexOf("<s:Header>")
+                    Dim iEndPos As Integer = strXML.IndexOf(sEndTag)
 
-                    Dim iLength As Integer = iFirstTagPos - iTokenPos
-                    If iTokenPos > -1 AndAlso iFirstTagPos > -1 Then
-                        iLength = iLength + sFirstTag.Length
+                    Dim iLength As Integer = iEndPos - iStartPos
+                    If iStartPos > -1 AndAlso iEndPos > -1 Then
+                        iLength = iLength + sEndTag.Length
 
-                        strXML = strXML.Remove(iTokenPos, iLength)
+                        strXML = strXML.Remove(iStartPos, iLength)
                     End If
                 End If
 

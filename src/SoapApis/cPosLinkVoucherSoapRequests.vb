@@ -297,15 +297,15 @@ Namespace SoapApis
                     ' An open tag at 40 and a close at 100 give 100 - 40 + 11 = 71 characters
                     ' removed. Other prefixes, or a start tag with attributes, leave the text
                     ' unchanged.
-                    Dim sFirstTag As String = "</s:Header>"
-                    Dim iTokenPos As Integer = strXML.IndexOf("<s:Header>")
-                    Dim iFirstTagPos As Integer = strXML.IndexOf(sFirstTag)
+                    Dim sEndTag As String = "</s:Header>"
+                    Dim iStartPos As Integer = strXML.IndexOf("<s:Header>")
+                    Dim iEndPos As Integer = strXML.IndexOf(sEndTag)
 
-                    Dim iLength As Integer = iFirstTagPos - iTokenPos
-                    If iTokenPos > -1 AndAlso iFirstTagPos > -1 Then
-                        iLength = iLength + sFirstTag.Length
+                    Dim iLength As Integer = iEndPos - iStartPos
+                    If iStartPos > -1 AndAlso iEndPos > -1 Then
+                        iLength = iLength + sEndTag.Length
 
-                        strXML = strXML.Remove(iTokenPos, iLength)
+                        strXML = strXML.Remove(iStartPos, iLength)
                     End If
                 End If
 
