@@ -246,15 +246,15 @@ Public Class cPosLinkLoyaltySoapRequests
             End Try
 
             'write out using writer
-            Dim objFileWriter As New StringWriter
-            Dim objXmlWriter As New XmlTextWriter(objFileWriter)
+            Dim objStringWriter As New StringWriter
+            Dim objXmlWriter As New XmlTextWriter(objStringWriter)
             objXmlWriter.Formatting = Formatting.Indented
             objDoc.WriteTo(objXmlWriter)
-            m_sResponse = objFileWriter.ToString
+            m_sResponse = objStringWriter.ToString
 
             'close
-            objFileWriter.Close()
-            objFileWriter.Dispose()
+            objStringWriter.Close()
+            objStringWriter.Dispose()
             objXmlWriter.Close()
 
             Dim szXml As String = objDoc.InnerXml.ToString
