@@ -403,15 +403,13 @@ Namespace SoapApis
                             As QuinyxWebService.PunchValidation
 
             ' All arguments are passed through unchanged, and timestamp is sent as given.
-            Dim ws_return = m_objService.wsdlPunch(apiKey, badgeNumber, cardNumber, action, externalCostCentre, timestamp)
-            Return ws_return
+            Return m_objService.wsdlPunch(apiKey, badgeNumber, cardNumber, action, externalCostCentre, timestamp)
         End Function
         Public Function wsdlGetTimePunches(ByVal apiKey As String, _
                     ByVal getTimePunchesRequest As QuinyxWebService.getTimePunchesRequest) _
                     As QuinyxWebService.GetTimePunchesResponse
 
-            Dim ws_return = m_objService.wsdlGetTimePunches(apiKey, getTimePunchesRequest)
-            Return ws_return
+            Return m_objService.wsdlGetTimePunches(apiKey, getTimePunchesRequest)
         End Function
 
     End Class
