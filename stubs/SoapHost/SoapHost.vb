@@ -192,7 +192,7 @@ Public Module SoapHost
                 Return
             End If
             Dim objFirst As XmlElement = objBody.ChildNodes.OfType(Of XmlElement)().FirstOrDefault()
-            Dim objOp As cOperation = Find(CStr(objContext.Request.Headers("SOAPAction")), objFirst, objContext.Request.Url.AbsolutePath)
+            Dim objOp As cOperation = Find(objContext.Request.Headers("SOAPAction"), objFirst, objContext.Request.Url.AbsolutePath)
             If objOp Is Nothing Then
                 Reply(objContext, 500, "text/xml; charset=utf-8", Fault("s:Client", "Server did not recognize the value of HTTP Header SOAPAction: " & objContext.Request.Headers("SOAPAction")))
                 Return
