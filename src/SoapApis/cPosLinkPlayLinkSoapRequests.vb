@@ -252,10 +252,10 @@ Public Class cPosLinkPlayLinkSoapRequests
         ''' A load failure is passed on to the caller, so no empty reader is returned in its place.
         ''' </summary>
         Protected Overrides Function GetReaderForMessage(message As SoapClientMessage, bufferSize As Integer) As XmlReader
-            Dim m_xmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
+            Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
             Dim doc As New XmlDocument
             Try
-                doc.Load(m_xmlReader)
+                doc.Load(objXmlReader)
             Catch ex As Exception
                 m_sResponse = String.Empty
                 Throw
@@ -279,11 +279,11 @@ Public Class cPosLinkPlayLinkSoapRequests
                 Dim sHeadEnd As String = "</s:Header>"
                 Dim iStartHeadPos As Int32 = sXml.IndexOf("<s:Header>")
                 Dim iEndHeadPos As Int32 = sXml.IndexOf(sHeadEnd)
-                Dim lngLength As Int32 = iEndHeadPos - iStartHeadPos
+                Dim iLength As Int32 = iEndHeadPos - iStartHeadPos
 
                 If iStartHeadPos > -1 AndAlso iEndHeadPos > -1 Then
-                    lngLength += sHeadEnd.Length
-                    sXml = sXml.Remove(iStartHeadPos, lngLength)
+                    iLength += sHeadEnd.Length
+                    sXml = sXml.Remove(iStartHeadPos, iLength)
 
                 End If
             End If

@@ -268,10 +268,10 @@ Public Class cPosLinkRoomSoapRequests
         ''' back without its SOAP header. If loading throws, the error is passed on to the caller.
         ''' </summary>
         Protected Overrides Function GetReaderForMessage(message As SoapClientMessage, bufferSize As Integer) As XmlReader
-            Dim m_xmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
+            Dim objXmlReader As XmlReader = MyBase.GetReaderForMessage(message, bufferSize)
             Dim doc As New XmlDocument
             Try
-                doc.Load(m_xmlReader)
+                doc.Load(objXmlReader)
             Catch ex As Exception
                 m_sResponse = String.Empty
                 Throw
@@ -299,11 +299,11 @@ Public Class cPosLinkRoomSoapRequests
                 Dim iEndHeadPos As Int32 = sXml.IndexOf(sHeadEnd)
                 ' Worked example: with "<s:Header>" at 20 and "</s:Header>" at 50, the length
                 ' becomes 30 + 11 = 41, removing characters 20 to 60 inclusive.
-                Dim lngLength As Int32 = iEndHeadPos - iStartHeadPos
+                Dim iLength As Int32 = iEndHeadPos - iStartHeadPos
 
                 If iStartHeadPos > -1 AndAlso iEndHeadPos > -1 Then
-                    lngLength += sHeadEnd.Length
-                    sXml = sXml.Remove(iStartHeadPos, lngLength)
+                    iLength += sHeadEnd.Length
+                    sXml = sXml.Remove(iStartHeadPos, iLength)
 
                 End If
             End If
